@@ -12,7 +12,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData01.NnsMaxByte = 3
         Me.txtData01.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData01.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData01.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData01.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData01.NnsMsg = ""
         Me.txtData01.NnsNextFocus = True
         Me.txtData01.NnsOnlyChar = ""
@@ -41,7 +41,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData15.Location = New System.Drawing.Point(562, 219)
         Me.txtData15.MaxLength = 3
         Me.txtData15.Name = "txtData15"
-        Me.txtData15.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData15.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData15.NnsDecimal = 0
         Me.txtData15.NnsDefault = "0"
         Me.txtData15.NnsErrValue = False
@@ -50,7 +50,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData15.NnsMaxByte = 3
         Me.txtData15.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData15.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData15.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData15.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData15.NnsMsg = ""
         Me.txtData15.NnsNextFocus = True
         Me.txtData15.NnsOnlyChar = ""
@@ -79,7 +79,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData14.Location = New System.Drawing.Point(522, 219)
         Me.txtData14.MaxLength = 3
         Me.txtData14.Name = "txtData14"
-        Me.txtData14.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData14.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData14.NnsDecimal = 0
         Me.txtData14.NnsDefault = "0"
         Me.txtData14.NnsErrValue = False
@@ -88,7 +88,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData14.NnsMaxByte = 3
         Me.txtData14.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData14.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData14.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData14.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData14.NnsMsg = ""
         Me.txtData14.NnsNextFocus = True
         Me.txtData14.NnsOnlyChar = ""
@@ -117,7 +117,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData13.Location = New System.Drawing.Point(482, 219)
         Me.txtData13.MaxLength = 3
         Me.txtData13.Name = "txtData13"
-        Me.txtData13.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData13.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData13.NnsDecimal = 0
         Me.txtData13.NnsDefault = "0"
         Me.txtData13.NnsErrValue = False
@@ -126,7 +126,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData13.NnsMaxByte = 3
         Me.txtData13.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData13.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData13.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData13.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData13.NnsMsg = ""
         Me.txtData13.NnsNextFocus = True
         Me.txtData13.NnsOnlyChar = ""
@@ -155,7 +155,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData12.Location = New System.Drawing.Point(442, 219)
         Me.txtData12.MaxLength = 3
         Me.txtData12.Name = "txtData12"
-        Me.txtData12.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData12.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData12.NnsDecimal = 0
         Me.txtData12.NnsDefault = "0"
         Me.txtData12.NnsErrValue = False
@@ -164,7 +164,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData12.NnsMaxByte = 3
         Me.txtData12.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData12.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData12.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData12.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData12.NnsMsg = ""
         Me.txtData12.NnsNextFocus = True
         Me.txtData12.NnsOnlyChar = ""
@@ -193,7 +193,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData11.Location = New System.Drawing.Point(402, 219)
         Me.txtData11.MaxLength = 3
         Me.txtData11.Name = "txtData11"
-        Me.txtData11.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData11.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData11.NnsDecimal = 0
         Me.txtData11.NnsDefault = "0"
         Me.txtData11.NnsErrValue = False
@@ -202,7 +202,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData11.NnsMaxByte = 3
         Me.txtData11.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData11.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData11.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData11.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData11.NnsMsg = ""
         Me.txtData11.NnsNextFocus = True
         Me.txtData11.NnsOnlyChar = ""
@@ -231,7 +231,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData20.Location = New System.Drawing.Point(760, 219)
         Me.txtData20.MaxLength = 3
         Me.txtData20.Name = "txtData20"
-        Me.txtData20.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData20.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData20.NnsDecimal = 0
         Me.txtData20.NnsDefault = "0"
         Me.txtData20.NnsErrValue = False
@@ -240,7 +240,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData20.NnsMaxByte = 3
         Me.txtData20.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData20.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData20.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData20.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData20.NnsMsg = ""
         Me.txtData20.NnsNextFocus = True
         Me.txtData20.NnsOnlyChar = ""
@@ -269,7 +269,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData19.Location = New System.Drawing.Point(720, 219)
         Me.txtData19.MaxLength = 3
         Me.txtData19.Name = "txtData19"
-        Me.txtData19.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData19.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData19.NnsDecimal = 0
         Me.txtData19.NnsDefault = "0"
         Me.txtData19.NnsErrValue = False
@@ -278,7 +278,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData19.NnsMaxByte = 3
         Me.txtData19.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData19.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData19.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData19.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData19.NnsMsg = ""
         Me.txtData19.NnsNextFocus = True
         Me.txtData19.NnsOnlyChar = ""
@@ -307,7 +307,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData18.Location = New System.Drawing.Point(680, 219)
         Me.txtData18.MaxLength = 3
         Me.txtData18.Name = "txtData18"
-        Me.txtData18.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData18.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData18.NnsDecimal = 0
         Me.txtData18.NnsDefault = "0"
         Me.txtData18.NnsErrValue = False
@@ -316,7 +316,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData18.NnsMaxByte = 3
         Me.txtData18.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData18.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData18.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData18.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData18.NnsMsg = ""
         Me.txtData18.NnsNextFocus = True
         Me.txtData18.NnsOnlyChar = ""
@@ -345,7 +345,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData17.Location = New System.Drawing.Point(640, 219)
         Me.txtData17.MaxLength = 3
         Me.txtData17.Name = "txtData17"
-        Me.txtData17.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData17.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData17.NnsDecimal = 0
         Me.txtData17.NnsDefault = "0"
         Me.txtData17.NnsErrValue = False
@@ -354,7 +354,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData17.NnsMaxByte = 3
         Me.txtData17.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData17.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData17.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData17.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData17.NnsMsg = ""
         Me.txtData17.NnsNextFocus = True
         Me.txtData17.NnsOnlyChar = ""
@@ -383,7 +383,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData16.Location = New System.Drawing.Point(600, 219)
         Me.txtData16.MaxLength = 3
         Me.txtData16.Name = "txtData16"
-        Me.txtData16.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData16.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData16.NnsDecimal = 0
         Me.txtData16.NnsDefault = "0"
         Me.txtData16.NnsErrValue = False
@@ -392,7 +392,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData16.NnsMaxByte = 3
         Me.txtData16.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData16.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData16.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData16.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData16.NnsMsg = ""
         Me.txtData16.NnsNextFocus = True
         Me.txtData16.NnsOnlyChar = ""
@@ -421,7 +421,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData35.Location = New System.Drawing.Point(562, 270)
         Me.txtData35.MaxLength = 3
         Me.txtData35.Name = "txtData35"
-        Me.txtData35.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData35.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData35.NnsDecimal = 0
         Me.txtData35.NnsDefault = "0"
         Me.txtData35.NnsErrValue = False
@@ -430,7 +430,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData35.NnsMaxByte = 3
         Me.txtData35.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData35.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData35.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData35.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData35.NnsMsg = ""
         Me.txtData35.NnsNextFocus = True
         Me.txtData35.NnsOnlyChar = ""
@@ -459,7 +459,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData34.Location = New System.Drawing.Point(522, 270)
         Me.txtData34.MaxLength = 3
         Me.txtData34.Name = "txtData34"
-        Me.txtData34.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData34.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData34.NnsDecimal = 0
         Me.txtData34.NnsDefault = "0"
         Me.txtData34.NnsErrValue = False
@@ -468,7 +468,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData34.NnsMaxByte = 3
         Me.txtData34.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData34.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData34.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData34.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData34.NnsMsg = ""
         Me.txtData34.NnsNextFocus = True
         Me.txtData34.NnsOnlyChar = ""
@@ -497,7 +497,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData33.Location = New System.Drawing.Point(482, 270)
         Me.txtData33.MaxLength = 3
         Me.txtData33.Name = "txtData33"
-        Me.txtData33.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData33.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData33.NnsDecimal = 0
         Me.txtData33.NnsDefault = "0"
         Me.txtData33.NnsErrValue = False
@@ -506,7 +506,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData33.NnsMaxByte = 3
         Me.txtData33.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData33.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData33.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData33.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData33.NnsMsg = ""
         Me.txtData33.NnsNextFocus = True
         Me.txtData33.NnsOnlyChar = ""
@@ -535,7 +535,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData32.Location = New System.Drawing.Point(442, 270)
         Me.txtData32.MaxLength = 3
         Me.txtData32.Name = "txtData32"
-        Me.txtData32.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData32.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData32.NnsDecimal = 0
         Me.txtData32.NnsDefault = "0"
         Me.txtData32.NnsErrValue = False
@@ -544,7 +544,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData32.NnsMaxByte = 3
         Me.txtData32.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData32.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData32.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData32.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData32.NnsMsg = ""
         Me.txtData32.NnsNextFocus = True
         Me.txtData32.NnsOnlyChar = ""
@@ -573,7 +573,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData31.Location = New System.Drawing.Point(402, 270)
         Me.txtData31.MaxLength = 3
         Me.txtData31.Name = "txtData31"
-        Me.txtData31.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData31.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData31.NnsDecimal = 0
         Me.txtData31.NnsDefault = "0"
         Me.txtData31.NnsErrValue = False
@@ -582,7 +582,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData31.NnsMaxByte = 3
         Me.txtData31.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData31.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData31.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData31.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData31.NnsMsg = ""
         Me.txtData31.NnsNextFocus = True
         Me.txtData31.NnsOnlyChar = ""
@@ -611,7 +611,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData40.Location = New System.Drawing.Point(760, 270)
         Me.txtData40.MaxLength = 3
         Me.txtData40.Name = "txtData40"
-        Me.txtData40.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData40.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData40.NnsDecimal = 0
         Me.txtData40.NnsDefault = "0"
         Me.txtData40.NnsErrValue = False
@@ -620,7 +620,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData40.NnsMaxByte = 3
         Me.txtData40.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData40.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData40.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData40.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData40.NnsMsg = ""
         Me.txtData40.NnsNextFocus = True
         Me.txtData40.NnsOnlyChar = ""
@@ -649,7 +649,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData39.Location = New System.Drawing.Point(720, 270)
         Me.txtData39.MaxLength = 3
         Me.txtData39.Name = "txtData39"
-        Me.txtData39.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData39.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData39.NnsDecimal = 0
         Me.txtData39.NnsDefault = "0"
         Me.txtData39.NnsErrValue = False
@@ -658,7 +658,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData39.NnsMaxByte = 3
         Me.txtData39.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData39.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData39.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData39.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData39.NnsMsg = ""
         Me.txtData39.NnsNextFocus = True
         Me.txtData39.NnsOnlyChar = ""
@@ -687,7 +687,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData38.Location = New System.Drawing.Point(680, 270)
         Me.txtData38.MaxLength = 3
         Me.txtData38.Name = "txtData38"
-        Me.txtData38.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData38.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData38.NnsDecimal = 0
         Me.txtData38.NnsDefault = "0"
         Me.txtData38.NnsErrValue = False
@@ -696,7 +696,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData38.NnsMaxByte = 3
         Me.txtData38.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData38.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData38.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData38.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData38.NnsMsg = ""
         Me.txtData38.NnsNextFocus = True
         Me.txtData38.NnsOnlyChar = ""
@@ -725,7 +725,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData37.Location = New System.Drawing.Point(640, 270)
         Me.txtData37.MaxLength = 3
         Me.txtData37.Name = "txtData37"
-        Me.txtData37.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData37.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData37.NnsDecimal = 0
         Me.txtData37.NnsDefault = "0"
         Me.txtData37.NnsErrValue = False
@@ -734,7 +734,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData37.NnsMaxByte = 3
         Me.txtData37.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData37.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData37.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData37.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData37.NnsMsg = ""
         Me.txtData37.NnsNextFocus = True
         Me.txtData37.NnsOnlyChar = ""
@@ -763,7 +763,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData36.Location = New System.Drawing.Point(600, 270)
         Me.txtData36.MaxLength = 3
         Me.txtData36.Name = "txtData36"
-        Me.txtData36.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData36.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData36.NnsDecimal = 0
         Me.txtData36.NnsDefault = "0"
         Me.txtData36.NnsErrValue = False
@@ -772,7 +772,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData36.NnsMaxByte = 3
         Me.txtData36.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData36.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData36.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData36.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData36.NnsMsg = ""
         Me.txtData36.NnsNextFocus = True
         Me.txtData36.NnsOnlyChar = ""
@@ -801,7 +801,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData25.Location = New System.Drawing.Point(164, 270)
         Me.txtData25.MaxLength = 3
         Me.txtData25.Name = "txtData25"
-        Me.txtData25.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData25.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData25.NnsDecimal = 0
         Me.txtData25.NnsDefault = "0"
         Me.txtData25.NnsErrValue = False
@@ -810,7 +810,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData25.NnsMaxByte = 3
         Me.txtData25.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData25.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData25.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData25.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData25.NnsMsg = ""
         Me.txtData25.NnsNextFocus = True
         Me.txtData25.NnsOnlyChar = ""
@@ -839,7 +839,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData24.Location = New System.Drawing.Point(124, 270)
         Me.txtData24.MaxLength = 3
         Me.txtData24.Name = "txtData24"
-        Me.txtData24.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData24.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData24.NnsDecimal = 0
         Me.txtData24.NnsDefault = "0"
         Me.txtData24.NnsErrValue = False
@@ -848,7 +848,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData24.NnsMaxByte = 3
         Me.txtData24.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData24.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData24.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
+        Me.txtData24.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData24.NnsMsg = ""
         Me.txtData24.NnsNextFocus = True
         Me.txtData24.NnsOnlyChar = ""
@@ -877,7 +877,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData23.Location = New System.Drawing.Point(84, 270)
         Me.txtData23.MaxLength = 3
         Me.txtData23.Name = "txtData23"
-        Me.txtData23.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角大文字
+        Me.txtData23.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData23.NnsDecimal = 0
         Me.txtData23.NnsDefault = "0"
 

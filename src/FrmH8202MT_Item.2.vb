@@ -6,12 +6,13 @@ Partial Public Class FrmH8202MT_Item
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents txtHDenp As NnsTextBox.NnsTextBox
+    Public gblnItem_Ok As Boolean
 
 #Region "画面ロード時の処理 "
     ''' <summary>
     ''' 画面ロード時の処理
     ''' </summary>
-    Private Sub FrmH8202MT_Item_Shown(sender As Object, e As EventArgs)
+    Private Sub FrmH8202MT_Item_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         '## コントロールの初期表示
 
         'メーカー
@@ -66,7 +67,7 @@ Partial Public Class FrmH8202MT_Item
     ''' <summary>
     ''' メニューフォームでのファンクションキーごとの処理
     ''' </summary>
-    Private Sub Frm分析表示_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Frm分析表示_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F1 To Keys.F24
                 '##ファンクションキーパネル以外でもキー処理したい場合は追加してください。

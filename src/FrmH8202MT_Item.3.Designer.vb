@@ -9,7 +9,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData23.NnsMaxByte = 3
         Me.txtData23.NnsMaxValue = CType(999, Long)
         Me.txtData23.NnsMinValue = CType(0, Long)
-        Me.txtData23.NnsMode = CType(1, Short)
+        Me.txtData23.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData23.NnsMsg = ""
         Me.txtData23.NnsNextFocus = True
         Me.txtData23.NnsOnlyChar = ""
@@ -38,7 +38,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData22.Location = New System.Drawing.Point(44, 270)
         Me.txtData22.MaxLength = 3
         Me.txtData22.Name = "txtData22"
-        Me.txtData22.NnsCharMode = CType(0, Short)
+        Me.txtData22.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData22.NnsDecimal = CType(0, Short)
         Me.txtData22.NnsDefault = "0"
         Me.txtData22.NnsErrValue = False
@@ -47,7 +47,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData22.NnsMaxByte = 3
         Me.txtData22.NnsMaxValue = CType(999, Long)
         Me.txtData22.NnsMinValue = CType(0, Long)
-        Me.txtData22.NnsMode = CType(1, Short)
+        Me.txtData22.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData22.NnsMsg = ""
         Me.txtData22.NnsNextFocus = True
         Me.txtData22.NnsOnlyChar = ""
@@ -76,7 +76,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData21.Location = New System.Drawing.Point(4, 270)
         Me.txtData21.MaxLength = 3
         Me.txtData21.Name = "txtData21"
-        Me.txtData21.NnsCharMode = CType(0, Short)
+        Me.txtData21.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData21.NnsDecimal = CType(0, Short)
         Me.txtData21.NnsDefault = "0"
         Me.txtData21.NnsErrValue = False
@@ -85,7 +85,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData21.NnsMaxByte = 3
         Me.txtData21.NnsMaxValue = CType(999, Long)
         Me.txtData21.NnsMinValue = CType(0, Long)
-        Me.txtData21.NnsMode = CType(1, Short)
+        Me.txtData21.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData21.NnsMsg = ""
         Me.txtData21.NnsNextFocus = True
         Me.txtData21.NnsOnlyChar = ""
@@ -114,7 +114,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData30.Location = New System.Drawing.Point(362, 270)
         Me.txtData30.MaxLength = 3
         Me.txtData30.Name = "txtData30"
-        Me.txtData30.NnsCharMode = CType(0, Short)
+        Me.txtData30.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData30.NnsDecimal = CType(0, Short)
         Me.txtData30.NnsDefault = "0"
         Me.txtData30.NnsErrValue = False
@@ -123,7 +123,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData30.NnsMaxByte = 3
         Me.txtData30.NnsMaxValue = CType(999, Long)
         Me.txtData30.NnsMinValue = CType(0, Long)
-        Me.txtData30.NnsMode = CType(1, Short)
+        Me.txtData30.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData30.NnsMsg = ""
         Me.txtData30.NnsNextFocus = True
         Me.txtData30.NnsOnlyChar = ""
@@ -152,7 +152,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData29.Location = New System.Drawing.Point(322, 270)
         Me.txtData29.MaxLength = 3
         Me.txtData29.Name = "txtData29"
-        Me.txtData29.NnsCharMode = CType(0, Short)
+        Me.txtData29.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData29.NnsDecimal = CType(0, Short)
         Me.txtData29.NnsDefault = "0"
         Me.txtData29.NnsErrValue = False
@@ -161,7 +161,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData29.NnsMaxByte = 3
         Me.txtData29.NnsMaxValue = CType(999, Long)
         Me.txtData29.NnsMinValue = CType(0, Long)
-        Me.txtData29.NnsMode = CType(1, Short)
+        Me.txtData29.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData29.NnsMsg = ""
         Me.txtData29.NnsNextFocus = True
         Me.txtData29.NnsOnlyChar = ""
@@ -190,7 +190,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData28.Location = New System.Drawing.Point(282, 270)
         Me.txtData28.MaxLength = 3
         Me.txtData28.Name = "txtData28"
-        Me.txtData28.NnsCharMode = CType(0, Short)
+        Me.txtData28.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData28.NnsDecimal = CType(0, Short)
         Me.txtData28.NnsDefault = "0"
         Me.txtData28.NnsErrValue = False
@@ -199,7 +199,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData28.NnsMaxByte = 3
         Me.txtData28.NnsMaxValue = CType(999, Long)
         Me.txtData28.NnsMinValue = CType(0, Long)
-        Me.txtData28.NnsMode = CType(1, Short)
+        Me.txtData28.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData28.NnsMsg = ""
         Me.txtData28.NnsNextFocus = True
         Me.txtData28.NnsOnlyChar = ""
@@ -228,7 +228,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData27.Location = New System.Drawing.Point(242, 270)
         Me.txtData27.MaxLength = 3
         Me.txtData27.Name = "txtData27"
-        Me.txtData27.NnsCharMode = CType(0, Short)
+        Me.txtData27.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData27.NnsDecimal = CType(0, Short)
         Me.txtData27.NnsDefault = "0"
         Me.txtData27.NnsErrValue = False
@@ -237,7 +237,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData27.NnsMaxByte = 3
         Me.txtData27.NnsMaxValue = CType(999, Long)
         Me.txtData27.NnsMinValue = CType(0, Long)
-        Me.txtData27.NnsMode = CType(1, Short)
+        Me.txtData27.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData27.NnsMsg = ""
         Me.txtData27.NnsNextFocus = True
         Me.txtData27.NnsOnlyChar = ""
@@ -266,7 +266,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData26.Location = New System.Drawing.Point(202, 270)
         Me.txtData26.MaxLength = 3
         Me.txtData26.Name = "txtData26"
-        Me.txtData26.NnsCharMode = CType(0, Short)
+        Me.txtData26.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData26.NnsDecimal = CType(0, Short)
         Me.txtData26.NnsDefault = "0"
         Me.txtData26.NnsErrValue = False
@@ -275,7 +275,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData26.NnsMaxByte = 3
         Me.txtData26.NnsMaxValue = CType(999, Long)
         Me.txtData26.NnsMinValue = CType(0, Long)
-        Me.txtData26.NnsMode = CType(1, Short)
+        Me.txtData26.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData26.NnsMsg = ""
         Me.txtData26.NnsNextFocus = True
         Me.txtData26.NnsOnlyChar = ""
@@ -304,7 +304,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData75.Location = New System.Drawing.Point(562, 372)
         Me.txtData75.MaxLength = 3
         Me.txtData75.Name = "txtData75"
-        Me.txtData75.NnsCharMode = CType(0, Short)
+        Me.txtData75.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData75.NnsDecimal = CType(0, Short)
         Me.txtData75.NnsDefault = "0"
         Me.txtData75.NnsErrValue = False
@@ -313,7 +313,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData75.NnsMaxByte = 3
         Me.txtData75.NnsMaxValue = CType(999, Long)
         Me.txtData75.NnsMinValue = CType(0, Long)
-        Me.txtData75.NnsMode = CType(1, Short)
+        Me.txtData75.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData75.NnsMsg = ""
         Me.txtData75.NnsNextFocus = True
         Me.txtData75.NnsOnlyChar = ""
@@ -342,7 +342,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData74.Location = New System.Drawing.Point(522, 372)
         Me.txtData74.MaxLength = 3
         Me.txtData74.Name = "txtData74"
-        Me.txtData74.NnsCharMode = CType(0, Short)
+        Me.txtData74.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData74.NnsDecimal = CType(0, Short)
         Me.txtData74.NnsDefault = "0"
         Me.txtData74.NnsErrValue = False
@@ -351,7 +351,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData74.NnsMaxByte = 3
         Me.txtData74.NnsMaxValue = CType(999, Long)
         Me.txtData74.NnsMinValue = CType(0, Long)
-        Me.txtData74.NnsMode = CType(1, Short)
+        Me.txtData74.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData74.NnsMsg = ""
         Me.txtData74.NnsNextFocus = True
         Me.txtData74.NnsOnlyChar = ""
@@ -380,7 +380,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData73.Location = New System.Drawing.Point(482, 372)
         Me.txtData73.MaxLength = 3
         Me.txtData73.Name = "txtData73"
-        Me.txtData73.NnsCharMode = CType(0, Short)
+        Me.txtData73.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData73.NnsDecimal = CType(0, Short)
         Me.txtData73.NnsDefault = "0"
         Me.txtData73.NnsErrValue = False
@@ -389,7 +389,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData73.NnsMaxByte = 3
         Me.txtData73.NnsMaxValue = CType(999, Long)
         Me.txtData73.NnsMinValue = CType(0, Long)
-        Me.txtData73.NnsMode = CType(1, Short)
+        Me.txtData73.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData73.NnsMsg = ""
         Me.txtData73.NnsNextFocus = True
         Me.txtData73.NnsOnlyChar = ""
@@ -418,7 +418,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData72.Location = New System.Drawing.Point(442, 372)
         Me.txtData72.MaxLength = 3
         Me.txtData72.Name = "txtData72"
-        Me.txtData72.NnsCharMode = CType(0, Short)
+        Me.txtData72.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData72.NnsDecimal = CType(0, Short)
         Me.txtData72.NnsDefault = "0"
         Me.txtData72.NnsErrValue = False
@@ -427,7 +427,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData72.NnsMaxByte = 3
         Me.txtData72.NnsMaxValue = CType(999, Long)
         Me.txtData72.NnsMinValue = CType(0, Long)
-        Me.txtData72.NnsMode = CType(1, Short)
+        Me.txtData72.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData72.NnsMsg = ""
         Me.txtData72.NnsNextFocus = True
         Me.txtData72.NnsOnlyChar = ""
@@ -456,7 +456,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData71.Location = New System.Drawing.Point(402, 372)
         Me.txtData71.MaxLength = 3
         Me.txtData71.Name = "txtData71"
-        Me.txtData71.NnsCharMode = CType(0, Short)
+        Me.txtData71.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData71.NnsDecimal = CType(0, Short)
         Me.txtData71.NnsDefault = "0"
         Me.txtData71.NnsErrValue = False
@@ -465,7 +465,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData71.NnsMaxByte = 3
         Me.txtData71.NnsMaxValue = CType(999, Long)
         Me.txtData71.NnsMinValue = CType(0, Long)
-        Me.txtData71.NnsMode = CType(1, Short)
+        Me.txtData71.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData71.NnsMsg = ""
         Me.txtData71.NnsNextFocus = True
         Me.txtData71.NnsOnlyChar = ""
@@ -494,7 +494,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData80.Location = New System.Drawing.Point(760, 372)
         Me.txtData80.MaxLength = 3
         Me.txtData80.Name = "txtData80"
-        Me.txtData80.NnsCharMode = CType(0, Short)
+        Me.txtData80.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData80.NnsDecimal = CType(0, Short)
         Me.txtData80.NnsDefault = "0"
         Me.txtData80.NnsErrValue = False
@@ -503,7 +503,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData80.NnsMaxByte = 3
         Me.txtData80.NnsMaxValue = CType(999, Long)
         Me.txtData80.NnsMinValue = CType(0, Long)
-        Me.txtData80.NnsMode = CType(1, Short)
+        Me.txtData80.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData80.NnsMsg = ""
         Me.txtData80.NnsNextFocus = True
         Me.txtData80.NnsOnlyChar = ""
@@ -532,7 +532,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData79.Location = New System.Drawing.Point(720, 372)
         Me.txtData79.MaxLength = 3
         Me.txtData79.Name = "txtData79"
-        Me.txtData79.NnsCharMode = CType(0, Short)
+        Me.txtData79.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData79.NnsDecimal = CType(0, Short)
         Me.txtData79.NnsDefault = "0"
         Me.txtData79.NnsErrValue = False
@@ -541,7 +541,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData79.NnsMaxByte = 3
         Me.txtData79.NnsMaxValue = CType(999, Long)
         Me.txtData79.NnsMinValue = CType(0, Long)
-        Me.txtData79.NnsMode = CType(1, Short)
+        Me.txtData79.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData79.NnsMsg = ""
         Me.txtData79.NnsNextFocus = True
         Me.txtData79.NnsOnlyChar = ""
@@ -570,7 +570,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData78.Location = New System.Drawing.Point(680, 372)
         Me.txtData78.MaxLength = 3
         Me.txtData78.Name = "txtData78"
-        Me.txtData78.NnsCharMode = CType(0, Short)
+        Me.txtData78.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData78.NnsDecimal = CType(0, Short)
         Me.txtData78.NnsDefault = "0"
         Me.txtData78.NnsErrValue = False
@@ -579,7 +579,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData78.NnsMaxByte = 3
         Me.txtData78.NnsMaxValue = CType(999, Long)
         Me.txtData78.NnsMinValue = CType(0, Long)
-        Me.txtData78.NnsMode = CType(1, Short)
+        Me.txtData78.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData78.NnsMsg = ""
         Me.txtData78.NnsNextFocus = True
         Me.txtData78.NnsOnlyChar = ""
@@ -608,7 +608,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData77.Location = New System.Drawing.Point(640, 372)
         Me.txtData77.MaxLength = 3
         Me.txtData77.Name = "txtData77"
-        Me.txtData77.NnsCharMode = CType(0, Short)
+        Me.txtData77.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData77.NnsDecimal = CType(0, Short)
         Me.txtData77.NnsDefault = "0"
         Me.txtData77.NnsErrValue = False
@@ -617,7 +617,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData77.NnsMaxByte = 3
         Me.txtData77.NnsMaxValue = CType(999, Long)
         Me.txtData77.NnsMinValue = CType(0, Long)
-        Me.txtData77.NnsMode = CType(1, Short)
+        Me.txtData77.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData77.NnsMsg = ""
         Me.txtData77.NnsNextFocus = True
         Me.txtData77.NnsOnlyChar = ""
@@ -646,7 +646,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData76.Location = New System.Drawing.Point(600, 372)
         Me.txtData76.MaxLength = 3
         Me.txtData76.Name = "txtData76"
-        Me.txtData76.NnsCharMode = CType(0, Short)
+        Me.txtData76.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData76.NnsDecimal = CType(0, Short)
         Me.txtData76.NnsDefault = "0"
         Me.txtData76.NnsErrValue = False
@@ -655,7 +655,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData76.NnsMaxByte = 3
         Me.txtData76.NnsMaxValue = CType(999, Long)
         Me.txtData76.NnsMinValue = CType(0, Long)
-        Me.txtData76.NnsMode = CType(1, Short)
+        Me.txtData76.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData76.NnsMsg = ""
         Me.txtData76.NnsNextFocus = True
         Me.txtData76.NnsOnlyChar = ""
@@ -684,7 +684,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData65.Location = New System.Drawing.Point(164, 372)
         Me.txtData65.MaxLength = 3
         Me.txtData65.Name = "txtData65"
-        Me.txtData65.NnsCharMode = CType(0, Short)
+        Me.txtData65.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData65.NnsDecimal = CType(0, Short)
         Me.txtData65.NnsDefault = "0"
         Me.txtData65.NnsErrValue = False
@@ -693,7 +693,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData65.NnsMaxByte = 3
         Me.txtData65.NnsMaxValue = CType(999, Long)
         Me.txtData65.NnsMinValue = CType(0, Long)
-        Me.txtData65.NnsMode = CType(1, Short)
+        Me.txtData65.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData65.NnsMsg = ""
         Me.txtData65.NnsNextFocus = True
         Me.txtData65.NnsOnlyChar = ""
@@ -722,7 +722,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData64.Location = New System.Drawing.Point(124, 372)
         Me.txtData64.MaxLength = 3
         Me.txtData64.Name = "txtData64"
-        Me.txtData64.NnsCharMode = CType(0, Short)
+        Me.txtData64.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData64.NnsDecimal = CType(0, Short)
         Me.txtData64.NnsDefault = "0"
         Me.txtData64.NnsErrValue = False
@@ -731,7 +731,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData64.NnsMaxByte = 3
         Me.txtData64.NnsMaxValue = CType(999, Long)
         Me.txtData64.NnsMinValue = CType(0, Long)
-        Me.txtData64.NnsMode = CType(1, Short)
+        Me.txtData64.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData64.NnsMsg = ""
         Me.txtData64.NnsNextFocus = True
         Me.txtData64.NnsOnlyChar = ""
@@ -760,7 +760,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData63.Location = New System.Drawing.Point(84, 372)
         Me.txtData63.MaxLength = 3
         Me.txtData63.Name = "txtData63"
-        Me.txtData63.NnsCharMode = CType(0, Short)
+        Me.txtData63.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData63.NnsDecimal = CType(0, Short)
         Me.txtData63.NnsDefault = "0"
         Me.txtData63.NnsErrValue = False
@@ -769,7 +769,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData63.NnsMaxByte = 3
         Me.txtData63.NnsMaxValue = CType(999, Long)
         Me.txtData63.NnsMinValue = CType(0, Long)
-        Me.txtData63.NnsMode = CType(1, Short)
+        Me.txtData63.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData63.NnsMsg = ""
         Me.txtData63.NnsNextFocus = True
         Me.txtData63.NnsOnlyChar = ""
@@ -798,7 +798,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData62.Location = New System.Drawing.Point(44, 372)
         Me.txtData62.MaxLength = 3
         Me.txtData62.Name = "txtData62"
-        Me.txtData62.NnsCharMode = CType(0, Short)
+        Me.txtData62.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData62.NnsDecimal = CType(0, Short)
         Me.txtData62.NnsDefault = "0"
         Me.txtData62.NnsErrValue = False
@@ -807,7 +807,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData62.NnsMaxByte = 3
         Me.txtData62.NnsMaxValue = CType(999, Long)
         Me.txtData62.NnsMinValue = CType(0, Long)
-        Me.txtData62.NnsMode = CType(1, Short)
+        Me.txtData62.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData62.NnsMsg = ""
         Me.txtData62.NnsNextFocus = True
         Me.txtData62.NnsOnlyChar = ""
@@ -836,7 +836,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData61.Location = New System.Drawing.Point(4, 372)
         Me.txtData61.MaxLength = 3
         Me.txtData61.Name = "txtData61"
-        Me.txtData61.NnsCharMode = CType(0, Short)
+        Me.txtData61.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData61.NnsDecimal = CType(0, Short)
         Me.txtData61.NnsDefault = "0"
         Me.txtData61.NnsErrValue = False
@@ -845,7 +845,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData61.NnsMaxByte = 3
         Me.txtData61.NnsMaxValue = CType(999, Long)
         Me.txtData61.NnsMinValue = CType(0, Long)
-        Me.txtData61.NnsMode = CType(1, Short)
+        Me.txtData61.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData61.NnsMsg = ""
         Me.txtData61.NnsNextFocus = True
         Me.txtData61.NnsOnlyChar = ""
@@ -874,7 +874,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData70.Location = New System.Drawing.Point(362, 372)
         Me.txtData70.MaxLength = 3
         Me.txtData70.Name = "txtData70"
-        Me.txtData70.NnsCharMode = CType(0, Short)
+        Me.txtData70.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData70.NnsDecimal = CType(0, Short)
         Me.txtData70.NnsDefault = "0"
 

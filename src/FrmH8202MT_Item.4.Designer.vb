@@ -12,7 +12,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData47.NnsMaxByte = 3
         Me.txtData47.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData47.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData47.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData47.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData47.NnsMsg = ""
         Me.txtData47.NnsNextFocus = True
         Me.txtData47.NnsOnlyChar = ""
@@ -41,7 +41,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData46.Location = New System.Drawing.Point(202, 321)
         Me.txtData46.MaxLength = 3
         Me.txtData46.Name = "txtData46"
-        Me.txtData46.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData46.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData46.NnsDecimal = 0
         Me.txtData46.NnsDefault = "0"
         Me.txtData46.NnsErrValue = False
@@ -50,7 +50,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData46.NnsMaxByte = 3
         Me.txtData46.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData46.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData46.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData46.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData46.NnsMsg = ""
         Me.txtData46.NnsNextFocus = True
         Me.txtData46.NnsOnlyChar = ""
@@ -79,7 +79,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData95.Location = New System.Drawing.Point(562, 424)
         Me.txtData95.MaxLength = 3
         Me.txtData95.Name = "txtData95"
-        Me.txtData95.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData95.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData95.NnsDecimal = 0
         Me.txtData95.NnsDefault = "0"
         Me.txtData95.NnsErrValue = False
@@ -88,7 +88,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData95.NnsMaxByte = 3
         Me.txtData95.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData95.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData95.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData95.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData95.NnsMsg = ""
         Me.txtData95.NnsNextFocus = True
         Me.txtData95.NnsOnlyChar = ""
@@ -117,7 +117,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData94.Location = New System.Drawing.Point(522, 424)
         Me.txtData94.MaxLength = 3
         Me.txtData94.Name = "txtData94"
-        Me.txtData94.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData94.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData94.NnsDecimal = 0
         Me.txtData94.NnsDefault = "0"
         Me.txtData94.NnsErrValue = False
@@ -126,7 +126,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData94.NnsMaxByte = 3
         Me.txtData94.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData94.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData94.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData94.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData94.NnsMsg = ""
         Me.txtData94.NnsNextFocus = True
         Me.txtData94.NnsOnlyChar = ""
@@ -155,7 +155,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData93.Location = New System.Drawing.Point(482, 424)
         Me.txtData93.MaxLength = 3
         Me.txtData93.Name = "txtData93"
-        Me.txtData93.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData93.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData93.NnsDecimal = 0
         Me.txtData93.NnsDefault = "0"
         Me.txtData93.NnsErrValue = False
@@ -164,7 +164,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData93.NnsMaxByte = 3
         Me.txtData93.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData93.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData93.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData93.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData93.NnsMsg = ""
         Me.txtData93.NnsNextFocus = True
         Me.txtData93.NnsOnlyChar = ""
@@ -193,7 +193,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData92.Location = New System.Drawing.Point(442, 424)
         Me.txtData92.MaxLength = 3
         Me.txtData92.Name = "txtData92"
-        Me.txtData92.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData92.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData92.NnsDecimal = 0
         Me.txtData92.NnsDefault = "0"
         Me.txtData92.NnsErrValue = False
@@ -202,7 +202,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData92.NnsMaxByte = 3
         Me.txtData92.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData92.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData92.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData92.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData92.NnsMsg = ""
         Me.txtData92.NnsNextFocus = True
         Me.txtData92.NnsOnlyChar = ""
@@ -231,7 +231,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData91.Location = New System.Drawing.Point(402, 424)
         Me.txtData91.MaxLength = 3
         Me.txtData91.Name = "txtData91"
-        Me.txtData91.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData91.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData91.NnsDecimal = 0
         Me.txtData91.NnsDefault = "0"
         Me.txtData91.NnsErrValue = False
@@ -240,7 +240,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData91.NnsMaxByte = 3
         Me.txtData91.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData91.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData91.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData91.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData91.NnsMsg = ""
         Me.txtData91.NnsNextFocus = True
         Me.txtData91.NnsOnlyChar = ""
@@ -269,7 +269,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData99.Location = New System.Drawing.Point(720, 424)
         Me.txtData99.MaxLength = 3
         Me.txtData99.Name = "txtData99"
-        Me.txtData99.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData99.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData99.NnsDecimal = 0
         Me.txtData99.NnsDefault = "0"
         Me.txtData99.NnsErrValue = False
@@ -278,7 +278,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData99.NnsMaxByte = 3
         Me.txtData99.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData99.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData99.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData99.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData99.NnsMsg = ""
         Me.txtData99.NnsNextFocus = True
         Me.txtData99.NnsOnlyChar = ""
@@ -307,7 +307,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData98.Location = New System.Drawing.Point(680, 424)
         Me.txtData98.MaxLength = 3
         Me.txtData98.Name = "txtData98"
-        Me.txtData98.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData98.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData98.NnsDecimal = 0
         Me.txtData98.NnsDefault = "0"
         Me.txtData98.NnsErrValue = False
@@ -316,7 +316,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData98.NnsMaxByte = 3
         Me.txtData98.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData98.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData98.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData98.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData98.NnsMsg = ""
         Me.txtData98.NnsNextFocus = True
         Me.txtData98.NnsOnlyChar = ""
@@ -345,7 +345,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData97.Location = New System.Drawing.Point(640, 424)
         Me.txtData97.MaxLength = 3
         Me.txtData97.Name = "txtData97"
-        Me.txtData97.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData97.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData97.NnsDecimal = 0
         Me.txtData97.NnsDefault = "0"
         Me.txtData97.NnsErrValue = False
@@ -354,7 +354,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData97.NnsMaxByte = 3
         Me.txtData97.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData97.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData97.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData97.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData97.NnsMsg = ""
         Me.txtData97.NnsNextFocus = True
         Me.txtData97.NnsOnlyChar = ""
@@ -383,7 +383,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData96.Location = New System.Drawing.Point(600, 424)
         Me.txtData96.MaxLength = 3
         Me.txtData96.Name = "txtData96"
-        Me.txtData96.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData96.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData96.NnsDecimal = 0
         Me.txtData96.NnsDefault = "0"
         Me.txtData96.NnsErrValue = False
@@ -392,7 +392,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData96.NnsMaxByte = 3
         Me.txtData96.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData96.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData96.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData96.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData96.NnsMsg = ""
         Me.txtData96.NnsNextFocus = True
         Me.txtData96.NnsOnlyChar = ""
@@ -421,7 +421,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData85.Location = New System.Drawing.Point(164, 424)
         Me.txtData85.MaxLength = 3
         Me.txtData85.Name = "txtData85"
-        Me.txtData85.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData85.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData85.NnsDecimal = 0
         Me.txtData85.NnsDefault = "0"
         Me.txtData85.NnsErrValue = False
@@ -430,7 +430,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData85.NnsMaxByte = 3
         Me.txtData85.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData85.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData85.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData85.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData85.NnsMsg = ""
         Me.txtData85.NnsNextFocus = True
         Me.txtData85.NnsOnlyChar = ""
@@ -459,7 +459,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData84.Location = New System.Drawing.Point(124, 424)
         Me.txtData84.MaxLength = 3
         Me.txtData84.Name = "txtData84"
-        Me.txtData84.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData84.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData84.NnsDecimal = 0
         Me.txtData84.NnsDefault = "0"
         Me.txtData84.NnsErrValue = False
@@ -468,7 +468,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData84.NnsMaxByte = 3
         Me.txtData84.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData84.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData84.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData84.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData84.NnsMsg = ""
         Me.txtData84.NnsNextFocus = True
         Me.txtData84.NnsOnlyChar = ""
@@ -497,7 +497,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData83.Location = New System.Drawing.Point(84, 424)
         Me.txtData83.MaxLength = 3
         Me.txtData83.Name = "txtData83"
-        Me.txtData83.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData83.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData83.NnsDecimal = 0
         Me.txtData83.NnsDefault = "0"
         Me.txtData83.NnsErrValue = False
@@ -506,7 +506,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData83.NnsMaxByte = 3
         Me.txtData83.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData83.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData83.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData83.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData83.NnsMsg = ""
         Me.txtData83.NnsNextFocus = True
         Me.txtData83.NnsOnlyChar = ""
@@ -535,7 +535,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData82.Location = New System.Drawing.Point(44, 424)
         Me.txtData82.MaxLength = 3
         Me.txtData82.Name = "txtData82"
-        Me.txtData82.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData82.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData82.NnsDecimal = 0
         Me.txtData82.NnsDefault = "0"
         Me.txtData82.NnsErrValue = False
@@ -544,7 +544,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData82.NnsMaxByte = 3
         Me.txtData82.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData82.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData82.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData82.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData82.NnsMsg = ""
         Me.txtData82.NnsNextFocus = True
         Me.txtData82.NnsOnlyChar = ""
@@ -573,7 +573,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData81.Location = New System.Drawing.Point(4, 424)
         Me.txtData81.MaxLength = 3
         Me.txtData81.Name = "txtData81"
-        Me.txtData81.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData81.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData81.NnsDecimal = 0
         Me.txtData81.NnsDefault = "0"
         Me.txtData81.NnsErrValue = False
@@ -582,7 +582,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData81.NnsMaxByte = 3
         Me.txtData81.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData81.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData81.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData81.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData81.NnsMsg = ""
         Me.txtData81.NnsNextFocus = True
         Me.txtData81.NnsOnlyChar = ""
@@ -611,7 +611,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData90.Location = New System.Drawing.Point(362, 424)
         Me.txtData90.MaxLength = 3
         Me.txtData90.Name = "txtData90"
-        Me.txtData90.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData90.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData90.NnsDecimal = 0
         Me.txtData90.NnsDefault = "0"
         Me.txtData90.NnsErrValue = False
@@ -620,7 +620,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData90.NnsMaxByte = 3
         Me.txtData90.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData90.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData90.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData90.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData90.NnsMsg = ""
         Me.txtData90.NnsNextFocus = True
         Me.txtData90.NnsOnlyChar = ""
@@ -649,7 +649,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData89.Location = New System.Drawing.Point(322, 424)
         Me.txtData89.MaxLength = 3
         Me.txtData89.Name = "txtData89"
-        Me.txtData89.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData89.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData89.NnsDecimal = 0
         Me.txtData89.NnsDefault = "0"
         Me.txtData89.NnsErrValue = False
@@ -658,7 +658,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData89.NnsMaxByte = 3
         Me.txtData89.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData89.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData89.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData89.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData89.NnsMsg = ""
         Me.txtData89.NnsNextFocus = True
         Me.txtData89.NnsOnlyChar = ""
@@ -687,7 +687,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData88.Location = New System.Drawing.Point(282, 424)
         Me.txtData88.MaxLength = 3
         Me.txtData88.Name = "txtData88"
-        Me.txtData88.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData88.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData88.NnsDecimal = 0
         Me.txtData88.NnsDefault = "0"
         Me.txtData88.NnsErrValue = False
@@ -696,7 +696,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData88.NnsMaxByte = 3
         Me.txtData88.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData88.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData88.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData88.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData88.NnsMsg = ""
         Me.txtData88.NnsNextFocus = True
         Me.txtData88.NnsOnlyChar = ""
@@ -725,7 +725,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData87.Location = New System.Drawing.Point(242, 424)
         Me.txtData87.MaxLength = 3
         Me.txtData87.Name = "txtData87"
-        Me.txtData87.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData87.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData87.NnsDecimal = 0
         Me.txtData87.NnsDefault = "0"
         Me.txtData87.NnsErrValue = False
@@ -734,7 +734,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData87.NnsMaxByte = 3
         Me.txtData87.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData87.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData87.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData87.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData87.NnsMsg = ""
         Me.txtData87.NnsNextFocus = True
         Me.txtData87.NnsOnlyChar = ""
@@ -763,7 +763,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData86.Location = New System.Drawing.Point(202, 424)
         Me.txtData86.MaxLength = 3
         Me.txtData86.Name = "txtData86"
-        Me.txtData86.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtData86.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtData86.NnsDecimal = 0
         Me.txtData86.NnsDefault = "0"
         Me.txtData86.NnsErrValue = False
@@ -772,7 +772,7 @@ Partial Class FrmH8202MT_Item
         Me.txtData86.NnsMaxByte = 3
         Me.txtData86.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtData86.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtData86.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtData86.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtData86.NnsMsg = ""
         Me.txtData86.NnsNextFocus = True
         Me.txtData86.NnsOnlyChar = ""
@@ -800,7 +800,7 @@ Partial Class FrmH8202MT_Item
         Me.txtSIIRESU.Location = New System.Drawing.Point(2, 146)
         Me.txtSIIRESU.MaxLength = 4
         Me.txtSIIRESU.Name = "txtSIIRESU"
-        Me.txtSIIRESU.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtSIIRESU.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtSIIRESU.NnsDecimal = 0
         Me.txtSIIRESU.NnsDefault = "0"
         Me.txtSIIRESU.NnsErrValue = False
@@ -809,7 +809,7 @@ Partial Class FrmH8202MT_Item
         Me.txtSIIRESU.NnsMaxByte = 4
         Me.txtSIIRESU.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txtSIIRESU.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSIIRESU.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtSIIRESU.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtSIIRESU.NnsMsg = ""
         Me.txtSIIRESU.NnsNextFocus = True
         Me.txtSIIRESU.NnsOnlyChar = ""
@@ -843,7 +843,7 @@ Partial Class FrmH8202MT_Item
         Me.txtHACYUSUU.Margin = New System.Windows.Forms.Padding(0)
         Me.txtHACYUSUU.MaxLength = 3
         Me.txtHACYUSUU.Name = "txtHACYUSUU"
-        Me.txtHACYUSUU.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC_ONLY
+        Me.txtHACYUSUU.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.None
         Me.txtHACYUSUU.NnsDecimal = 0
         Me.txtHACYUSUU.NnsDefault = ""
         Me.txtHACYUSUU.NnsErrValue = False
@@ -852,7 +852,7 @@ Partial Class FrmH8202MT_Item
         Me.txtHACYUSUU.NnsMaxByte = 3
         Me.txtHACYUSUU.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtHACYUSUU.NnsMinValue = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.txtHACYUSUU.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DIGIT
+        Me.txtHACYUSUU.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Confirm
         Me.txtHACYUSUU.NnsMsg = ""
         Me.txtHACYUSUU.NnsNextFocus = True
         Me.txtHACYUSUU.NnsOnlyChar = ""

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmH8202MT_Item
     Inherits System.Windows.Forms.Form
 
