@@ -60,11 +60,11 @@ Namespace cntFkeyPanel
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
             Dim intW As Integer = (Width - 8) \ C_KEYS
-            mlblMsg.SetBounds(4, 4, Width \ 2, 28)
-            mPbar.SetBounds(Width \ 2 + 8, 6, Width \ 2 - 14, 24)
             For intKey As Integer = 1 To C_KEYS
-                mbtnKey(intKey).SetBounds(4 + (intKey - 1) * intW, 36, intW - 2, Height - 40)
+                mbtnKey(intKey).SetBounds(4 + (intKey - 1) * intW, 4, intW - 2, Height - 40)
             Next
+            mlblMsg.SetBounds(4, Height - 33, Width \ 2, 28)
+            mPbar.SetBounds(Width \ 2 + 8, Height - 31, Width \ 2 - 14, 24)
         End Sub
 
         Public Sub mcntFP_Init()
@@ -87,9 +87,9 @@ Namespace cntFkeyPanel
                     For intKey As Integer = 1 To C_KEYS
                         With mbtnKey(intKey)
                             .Text = mcntFPstrL_NAME(intKey) & vbCrLf & mcntFPstrB_NAME(intKey)
-                            .BackColor = mcntFPcolBColor(intKey)
-                            .ForeColor = mcntFPcolFColor(intKey)
                             .Enabled = mcntFPintF_FUNC(0) AndAlso mcntFPintF_FUNC(intKey)
+                            .BackColor = If(.Enabled, mcntFPcolBColor(intKey), Color.Gainsboro)
+                            .ForeColor = mcntFPcolFColor(intKey)
                         End With
                     Next
                 Case 5
