@@ -99,12 +99,14 @@ Partial Public Class FrmH8202MT_Item
 
             Case 11
                 Call Subbtn未処理_Click()
-
+                ' A refused save (remainder below 0) keeps the dialog open.
+                If CInt(lblZAN.Text) < 0 Then Exit Sub
                 gblnItem_Ok = True
                 Me.Close()
             Case 12
                 Call Subbtn済_Click()
-
+                ' A refused save (remainder below 0) keeps the dialog open.
+                If CInt(lblZAN.Text) < 0 Then Exit Sub
                 gblnItem_Ok = True
                 Me.Close()
         End Select

@@ -13,6 +13,7 @@ Public Module Harness
     Public Const C_DB As String = "Server=localhost;Port=3306;Database=h8202mt;User ID=h8202mt;Password=h8202mt"
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly mHandlers As New List(Of Func(Of Form, Boolean))
+    Private mHandlerError As Exception
 
     Public ReadOnly Property Root As String
         Get
@@ -84,6 +85,11 @@ Public Module Harness
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
+        ' A timer does not tick again while its own tick runs, and a handler may open a modal form:
+        ' each tick hands the watch to a new timer.
+        CType(sender, Windows.Forms.Timer).Dispose()
+        mTimers.Remove(CType(sender, Windows.Forms.Timer))
+        StartTimer()
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If frm.GetType().Name = "MessageBoxForm" AndAlso frm.Visible Then
                 Messages.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
@@ -91,12 +97,27 @@ Public Module Harness
                 Return
             End If
             For Each act As Func(Of Form, Boolean) In mHandlers.ToList()
-                If frm.Visible AndAlso act(frm) Then
-                    mHandlers.Remove(act)
+                If Not frm.Visible Then Continue For
+                ' Out of the list while it runs, so that a modal form it opens does not call it again.
+                mHandlers.Remove(act)
+                Try
+                    If act(frm) Then Return
+                Catch ex As Exception
+                    mHandlerError = ex
                     Return
-                End If
+                End Try
+                mHandlers.Add(act)
             Next
         Next
+    End Sub
+
+    Private ReadOnly mTimers As New List(Of Windows.Forms.Timer)
+
+    Private Sub StartTimer()
+        Dim tmr As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tmr.Tick, AddressOf Tick
+        mTimers.Add(tmr)
+        tmr.Start()
     End Sub
 
     Public Sub Pump()
@@ -111,12 +132,11 @@ Public Module Harness
         ResetDatabase()
         Messages.Clear()
         mHandlers.Clear()
+        mHandlerError = Nothing
         If prepare IsNot Nothing Then prepare()
         Dim errBody As Exception = Nothing
         Dim thd As New Thread(Sub()
-                                  Using tmr As New Windows.Forms.Timer With {.Interval = 50}
-                                      AddHandler tmr.Tick, AddressOf Tick
-                                      tmr.Start()
+                                  StartTimer()
                                       Try
                                           ResetProgram()
                                           Dim frm As New mFrmH8202MT
@@ -127,12 +147,14 @@ Public Module Harness
                                       Catch ex As Exception
                                           errBody = ex
                                       End Try
-                                  End Using
-                              End Sub)
+                                  mTimers.ForEach(Sub(t) t.Dispose())
+                                  mTimers.Clear()
+                              End Sub, 64 * 1024 * 1024)
         thd.SetApartmentState(ApartmentState.STA)
         thd.Start()
         thd.Join()
         If errBody IsNot Nothing Then Throw New Exception(errBody.ToString())
+        If mHandlerError IsNot Nothing Then Throw New Exception(mHandlerError.ToString())
     End Sub
 
     ''' <summary>A key pressed on the form, as the keyboard sends it.</summary>
