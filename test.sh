@@ -1,22 +1,13 @@
 #!/usr/bin/env bash
-# Installs what the machine lacks (Debian), starts MariaDB with the sample database, builds H8202MT and
-# runs all tests under Xvfb.
+# Gets the machine ready (stubs/setup.sh), builds H8202MT and runs all tests under Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")"
-need=""
-for p in mono-complete xvfb xauth mariadb-server fonts-ipafont-gothic; do
-  dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
-done
-if [ -n "$need" ]; then
-  apt-get update -qq
-  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
-fi
-bash stubs/db.sh
+bash stubs/setup.sh
 dotnet build tests/Tests.vbproj -v q -nologo
 cd tests/bin/Debug/net48
 export MONO_IOMAP=all
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.dll -noshadow 2>&1 | tee /tmp/h8202mt-tests.log
+xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.dll -noshadow -noappdomain 2>&1 | tee /tmp/h8202mt-tests.log
 rc=${PIPESTATUS[0]}
 set -e
 # The summary as a plain line: N passed, N failed.

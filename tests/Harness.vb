@@ -14,6 +14,14 @@ Public Module Harness
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly mHandlers As New List(Of Func(Of Form, Boolean))
     Private mHandlerError As Exception
+    Private ReadOnly mForms As New HashSet(Of Form)
+
+    Private Sub DisposeForms()
+        For Each frm As Form In mForms
+            frm.Dispose()
+        Next
+        mForms.Clear()
+    End Sub
 
     Public ReadOnly Property Root As String
         Get
@@ -63,6 +71,11 @@ Public Module Harness
 
     ''' <summary>The module state a new start of the program has.</summary>
     Private Sub ResetProgram()
+        ' Forms are disposed on this thread: a finalizer that disposes one ends the run under Mono.
+        For Each frm As Form In {gFrmItem, gFrmH8410MT, gFrmMs_Get}
+            If frm IsNot Nothing Then mForms.Add(frm)
+        Next
+        DisposeForms()
         gobjCommDB = New clsCommDB.mclsCommDB
         gobjTenpo = New clsTENPO.mclsTENPO
         gobjSystm = New clsSYSTM.mclsSYSTM
@@ -73,6 +86,7 @@ Public Module Harness
         gobjIDOTZ = New clsIDOT.ClsIDOT
         gFrmH8410MT = New H8410MT.frmH8410MT
         gFrmItem = New FrmH8202MT_Item
+        mForms.UnionWith({gFrmItem, gFrmH8410MT, gFrmMs_Get})
         gdtbMain = New DataTable
         gdtbTenpo = New DataTable
         gintTenpo_Max = 0
@@ -91,6 +105,7 @@ Public Module Harness
         mTimers.Remove(CType(sender, Windows.Forms.Timer))
         StartTimer()
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            mForms.Add(frm)
             If frm.GetType().Name = "MessageBoxForm" AndAlso frm.Visible Then
                 Messages.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
                 frm.DialogResult = DialogResult.OK
@@ -103,7 +118,11 @@ Public Module Harness
                 Try
                     If act(frm) Then Return
                 Catch ex As Exception
+                    ' The test has failed: the modal forms close, so that the run goes on.
                     mHandlerError = ex
+                    For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).Skip(1).Reverse().ToList()
+                        frmOpen.Close()
+                    Next
                     Return
                 End Try
                 mHandlers.Add(act)
@@ -140,6 +159,7 @@ Public Module Harness
                                       Try
                                           ResetProgram()
                                           Dim frm As New mFrmH8202MT
+                                          mForms.Add(frm)
                                           frm.Show()
                                           Pump()
                                           body(frm)
@@ -149,16 +169,18 @@ Public Module Harness
                                       End Try
                                   mTimers.ForEach(Sub(t) t.Dispose())
                                   mTimers.Clear()
+                                  DisposeForms()
                               End Sub, 64 * 1024 * 1024)
         thd.SetApartmentState(ApartmentState.STA)
         thd.Start()
         thd.Join()
-        If errBody IsNot Nothing Then Throw New Exception(errBody.ToString())
+        ' A handler's failure comes first: the body fails after it for want of what it did.
         If mHandlerError IsNot Nothing Then Throw New Exception(mHandlerError.ToString())
+        If errBody IsNot Nothing Then Throw New Exception(errBody.ToString())
     End Sub
 
     ''' <summary>A key pressed on the form, as the keyboard sends it.</summary>
-    Public Sub PressKey(frm As Form, key As Keys)
+    Public Sub PressKey(frm As Control, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(key)})
         Pump()
     End Sub
