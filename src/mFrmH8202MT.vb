@@ -1413,6 +1413,8 @@ Public Class mFrmH8202MT
         If blnReturn Then
             mtrnOracle.Commit()
         Else
+            ' A step that failed outside FncSQL_write_Exec left the transaction open.
+            If mtrnOracle.Connection IsNot Nothing Then mtrnOracle.Rollback()
             MsgBox("配分表の更新はできませんでした。")
         End If
 

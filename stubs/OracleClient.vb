@@ -59,6 +59,13 @@ Namespace Oracle.DataAccess.Client
             Inner = transaction
         End Sub
 
+        ''' <summary>The connection while the transaction is open; Nothing once it is committed or rolled back.</summary>
+        Public ReadOnly Property Connection As OracleConnection
+            Get
+                Return If(mConnection.OpenTransaction Is Me, mConnection, Nothing)
+            End Get
+        End Property
+
         Public Sub Commit()
             Inner.Commit()
             mConnection.OpenTransaction = Nothing

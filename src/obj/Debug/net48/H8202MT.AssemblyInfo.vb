@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("H8202MT"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+3216ed739b70e3d33f1f24b528f281a1972e50f4"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+a2daf087d286d67727c8340a2d86ebbf9c4811ea"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("H8202MT"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("H8202MT"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
