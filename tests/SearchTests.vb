@@ -113,4 +113,56 @@ Public Class SearchTests
                         Assert.False(frm.CntFP.mcntFPintF_FUNC(Const_F6) Or frm.CntFP.mcntFPintF_FUNC(Const_F11) Or frm.CntFP.mcntFPintF_FUNC(Const_F12))
                     End Sub)
     End Sub
+    <Fact>
+    Public Sub Dialog_F11_WritesTheStoresAndClearsThePrintedMark()
+        WithProgram(Sub(frm)
+                        Search(frm, "101", "A-100", "5001")
+                        Dim row As DataRow = MainRow("A-100", "BLK", "L")
+                        WhenOpen(Function(f)
+                                     Dim item = TryCast(f, FrmH8202MT_Item)
+                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(11) Then Return False
+                                     item.txtSIIRESU.Text = "7"
+                                     item.SubITEM_COMPUTE()
+                                     PressKey(item, Keys.F11)
+                                     Return True
+                                 End Function)
+                        DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
+                        Assert.Equal({7, 3, 0, "0", " "}, {row("SIIRESUU"), row("DATA00"), row("SUMI"), row("DATA02").ToString(), row("SUMIX")})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Dialog_F8_ShowsTheItemInTheImageViewer()
+        WithProgram(Sub(frm)
+                        Search(frm, "102", "D-400", Nothing)
+                        Dim strShown As String = Nothing
+                        WhenOpen(Function(f)
+                                     Dim item = TryCast(f, FrmH8202MT_Item)
+                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(8) Then Return False
+                                     WhenOpen(Function(v)
+                                                  Dim viewer = TryCast(v, H8410MT.frmH8410MT)
+                                                  If viewer Is Nothing Then Return False
+                                                  strShown = viewer.mintMAKER & " " & viewer.mstrHINBAN
+                                                  viewer.Close()
+                                                  Return True
+                                              End Function)
+                                     PressKey(item, Keys.F8)
+                                     item.CntFP1.cntFkey_Down_Chk(3)
+                                     Return True
+                                 End Function)
+                        DoubleClickRow(frm, 0)
+                        Assert.Equal("102 D-400", strShown)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Enter_MovesToTheNextControl()
+        WithProgram(Sub(frm)
+                        frm.Activate()
+                        frm.txtMAKER.Focus()
+                        Pump()
+                        PressKey(frm, Keys.Enter)
+                        Assert.Same(frm.cbHinban, frm.ActiveControl)
+                    End Sub)
+    End Sub
 End Class

@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Stubs"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+a2daf087d286d67727c8340a2d86ebbf9c4811ea"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+82a8edc1bd57150c2c9147300186461ca493bc16"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Stubs"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Stubs"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
