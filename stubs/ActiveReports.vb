@@ -108,6 +108,11 @@ Namespace GrapeCity.ActiveReports
             If mintPage > mintLast Then e.Cancel = True
         End Sub
 
+        Protected Overrides Sub OnQueryPageSettings(e As QueryPageSettingsEventArgs)
+            MyBase.OnQueryPageSettings(e)
+            e.PageSettings.Landscape = mDocument.Pages(mintPage).Width > mDocument.Pages(mintPage).Height
+        End Sub
+
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
             ' The printer's graphics count in hundredths of an inch.
@@ -184,7 +189,7 @@ Namespace GrapeCity.ActiveReports.Document.Section
         Public Sub Draw(g As Graphics, x As Single, y As Single, sngScale As Single)
             For Each item As PageItem In Items
                 Dim rect As New RectangleF(x + item.Bounds.X * sngScale, y + item.Bounds.Y * sngScale, item.Bounds.Width * sngScale, item.Bounds.Height * sngScale)
-                Using fnt As New Font(item.Font.FontFamily, item.Font.SizeInPoints / 72 * sngScale, item.Font.Style, GraphicsUnit.Pixel),
+                Using fnt As New Font(item.Font.FontFamily, item.Font.SizeInPoints / 72 * sngScale, item.Font.Style, GraphicsUnit.World),
                       fmt As New StringFormat With {.Alignment = CType(item.Alignment, StringAlignment), .LineAlignment = StringAlignment.Center, .FormatFlags = StringFormatFlags.NoWrap}
                     g.DrawString(item.Text, fnt, Brushes.Black, rect, fmt)
                 End Using

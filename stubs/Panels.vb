@@ -61,10 +61,10 @@ Namespace cntFkeyPanel
             MyBase.OnLayout(e)
             Dim intW As Integer = (Width - 8) \ C_KEYS
             For intKey As Integer = 1 To C_KEYS
-                mbtnKey(intKey).SetBounds(4 + (intKey - 1) * intW, 4, intW - 2, Height - 40)
+                mbtnKey(intKey).SetBounds(4 + (intKey - 1) * intW, 4, intW - 2, 40)
             Next
-            mlblMsg.SetBounds(4, Height - 33, Width \ 2, 28)
-            mPbar.SetBounds(Width \ 2 + 8, Height - 31, Width \ 2 - 14, 24)
+            mlblMsg.SetBounds(4, 48, Width \ 2, 24)
+            mPbar.SetBounds(Width \ 2 + 8, 48, Width \ 2 - 14, 24)
         End Sub
 
         Public Sub mcntFP_Init()

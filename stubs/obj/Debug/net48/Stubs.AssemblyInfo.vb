@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Stubs"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+82a8edc1bd57150c2c9147300186461ca493bc16"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+943a3c2bec6ec5b4ba15676ec77fd358077d772a"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Stubs"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Stubs"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
