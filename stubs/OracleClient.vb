@@ -8,7 +8,6 @@ Imports MySqlConnector
 Namespace Oracle.DataAccess.Client
 
     Public Class OracleConnection
-        Implements IDisposable
 
         Friend ReadOnly Inner As New MySqlConnection
         Friend OpenTransaction As OracleTransaction
@@ -44,10 +43,6 @@ Namespace Oracle.DataAccess.Client
             OpenTransaction = New OracleTransaction(Me, Inner.BeginTransaction())
             Return OpenTransaction
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
-        End Sub
     End Class
 
     Public Class OracleTransaction

@@ -98,6 +98,16 @@ Public Module Harness
         mHandlers.Add(act)
     End Sub
 
+    ''' <summary>Runs act on the allocation dialog once its keys are set up.</summary>
+    Public Sub WhenItemDialog(act As Action(Of FrmH8202MT_Item))
+        WhenOpen(Function(f)
+                     Dim item = TryCast(f, FrmH8202MT_Item)
+                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(12) Then Return False
+                     act(item)
+                     Return True
+                 End Function)
+    End Sub
+
     Private Sub Tick(sender As Object, e As EventArgs)
         ' A timer does not tick again while its own tick runs, and a handler may open a modal form:
         ' each tick hands the watch to a new timer.

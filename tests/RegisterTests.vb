@@ -10,15 +10,12 @@ Public Class RegisterTests
     Public Sub F12_RewritesThePlanAsEdited()
         WithProgram(Sub(frm)
                         Search(frm, "101", "A-100", "5001")
-                        WhenOpen(Function(f)
-                                     Dim item = TryCast(f, FrmH8202MT_Item)
-                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(12) Then Return False
-                                     item.txtData01.Text = "0"
-                                     item.txtData04.Text = "4"
-                                     item.SubITEM_COMPUTE()
-                                     item.CntFP1.cntFkey_Down_Chk(12)
-                                     Return True
-                                 End Function)
+                        WhenItemDialog(Sub(item)
+                                           item.txtData01.Text = "0"
+                                           item.txtData04.Text = "4"
+                                           item.SubITEM_COMPUTE()
+                                           item.CntFP1.cntFkey_Down_Chk(12)
+                                       End Sub)
                         DoubleClickRow(frm, gdtbMain.Rows.IndexOf(MainRow("A-100", "BLK", "M")))
                         frm.CntFP.cntFkey_Down_Chk(Const_F12)
                         Assert.Equal(0, frm.dgvMain.Rows.Count)

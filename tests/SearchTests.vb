@@ -56,19 +56,16 @@ Public Class SearchTests
         WithProgram(Sub(frm)
                         Search(frm, "101", "A-100", "5001")
                         Dim row As DataRow = MainRow("A-100", "BLK", "M")
-                        WhenOpen(Function(f)
-                                     Dim item = TryCast(f, FrmH8202MT_Item)
-                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(12) Then Return False
-                                     Assert.Equal("A-100", item.txtHinban.Text)
-                                     Assert.Equal("2", item.lblData01.Text)
-                                     Assert.False(item.txtData05.Visible)
-                                     item.txtData03.Text = "1"
-                                     item.SubITEM_COMPUTE()
-                                     Assert.Equal("9", item.lblGOUKEI.Text)
-                                     Assert.Equal(Color.Green, item.lblZAN.ForeColor)
-                                     PressKey(item, Keys.F12)
-                                     Return True
-                                 End Function)
+                        WhenItemDialog(Sub(item)
+                                           Assert.Equal("A-100", item.txtHinban.Text)
+                                           Assert.Equal("2", item.lblData01.Text)
+                                           Assert.False(item.txtData05.Visible)
+                                           item.txtData03.Text = "1"
+                                           item.SubITEM_COMPUTE()
+                                           Assert.Equal("9", item.lblGOUKEI.Text)
+                                           Assert.Equal(Color.Green, item.lblZAN.ForeColor)
+                                           PressKey(item, Keys.F12)
+                                       End Sub)
                         DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
                         Assert.Equal({3, 5, 1, 0, 1}, {row("DATA01"), row("DATA02"), row("DATA03"), row("DATA04"), row("DATA00")}.Select(Function(v) CInt(v)).ToArray())
                         Assert.Equal(1, row("SUMI"))
@@ -83,17 +80,14 @@ Public Class SearchTests
                         Search(frm, "101", "A-100", "5001")
                         Dim row As DataRow = MainRow("A-100", "BLK", "M")
                         Dim blnStillOpen As Boolean
-                        WhenOpen(Function(f)
-                                     Dim item = TryCast(f, FrmH8202MT_Item)
-                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(12) Then Return False
-                                     item.txtData04.Text = "9"
-                                     item.SubITEM_COMPUTE()
-                                     Assert.Equal(Color.Red, item.lblZAN.ForeColor)
-                                     item.CntFP1.cntFkey_Down_Chk(12)
-                                     blnStillOpen = item.Visible
-                                     item.CntFP1.cntFkey_Down_Chk(3)
-                                     Return True
-                                 End Function)
+                        WhenItemDialog(Sub(item)
+                                           item.txtData04.Text = "9"
+                                           item.SubITEM_COMPUTE()
+                                           Assert.Equal(Color.Red, item.lblZAN.ForeColor)
+                                           item.CntFP1.cntFkey_Down_Chk(12)
+                                           blnStillOpen = item.Visible
+                                           item.CntFP1.cntFkey_Down_Chk(3)
+                                       End Sub)
                         DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
                         Assert.Equal({"残数＜０の為、登録はできません。"}, Messages)
                         Assert.True(blnStillOpen)
@@ -118,14 +112,11 @@ Public Class SearchTests
         WithProgram(Sub(frm)
                         Search(frm, "101", "A-100", "5001")
                         Dim row As DataRow = MainRow("A-100", "BLK", "L")
-                        WhenOpen(Function(f)
-                                     Dim item = TryCast(f, FrmH8202MT_Item)
-                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(11) Then Return False
-                                     item.txtSIIRESU.Text = "7"
-                                     item.SubITEM_COMPUTE()
-                                     PressKey(item, Keys.F11)
-                                     Return True
-                                 End Function)
+                        WhenItemDialog(Sub(item)
+                                           item.txtSIIRESU.Text = "7"
+                                           item.SubITEM_COMPUTE()
+                                           PressKey(item, Keys.F11)
+                                       End Sub)
                         DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
                         Assert.Equal({7, 3, 0, "0", " "}, {row("SIIRESUU"), row("DATA00"), row("SUMI"), row("DATA02").ToString(), row("SUMIX")})
                     End Sub)
@@ -136,20 +127,17 @@ Public Class SearchTests
         WithProgram(Sub(frm)
                         Search(frm, "102", "D-400", Nothing)
                         Dim strShown As String = Nothing
-                        WhenOpen(Function(f)
-                                     Dim item = TryCast(f, FrmH8202MT_Item)
-                                     If item Is Nothing OrElse Not item.CntFP1.mcntFPintF_FUNC(8) Then Return False
-                                     WhenOpen(Function(v)
-                                                  Dim viewer = TryCast(v, H8410MT.frmH8410MT)
-                                                  If viewer Is Nothing Then Return False
-                                                  strShown = viewer.mintMAKER & " " & viewer.mstrHINBAN
-                                                  viewer.Close()
-                                                  Return True
-                                              End Function)
-                                     PressKey(item, Keys.F8)
-                                     item.CntFP1.cntFkey_Down_Chk(3)
-                                     Return True
-                                 End Function)
+                        WhenItemDialog(Sub(item)
+                                           WhenOpen(Function(v)
+                                                        Dim viewer = TryCast(v, H8410MT.frmH8410MT)
+                                                        If viewer Is Nothing Then Return False
+                                                        strShown = viewer.mintMAKER & " " & viewer.mstrHINBAN
+                                                        viewer.Close()
+                                                        Return True
+                                                    End Function)
+                                           PressKey(item, Keys.F8)
+                                           item.CntFP1.cntFkey_Down_Chk(3)
+                                       End Sub)
                         DoubleClickRow(frm, 0)
                         Assert.Equal("102 D-400", strShown)
                     End Sub)
