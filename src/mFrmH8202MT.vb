@@ -139,6 +139,8 @@ Public Class mFrmH8202MT
 
         '///初期設定ファイル読込
         SubReadIni()
+        ' SubReadIni closes the form when the screen file cannot be read; FormClosed has released the classes.
+        If Me.IsDisposed Then Exit Sub
 
 
         '///期首　締日の取得

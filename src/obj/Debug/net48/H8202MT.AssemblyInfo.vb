@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("H8202MT"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+46e3af60b780f677c2fbc299acf4ebdd4764b49a"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+fab2811416913c5f7270945b2d80279390833d98"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("H8202MT"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("H8202MT"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
