@@ -409,8 +409,9 @@ Partial Public Class FrmH8202MT_Item
         Dim lstrColumnName As String
         Dim drwMain As DataRow
 
-        ' The save guard reads the remainder last shown by SubITEM_COMPUTE and does not recompute
-        ' it, so the label must be current before F11 or F12 reaches here.
+        ' F11 or F12 may come while a store box still has the focus, before its LostFocus has
+        ' recomputed the total: the save guard brings the total and remainder up to date first.
+        SubITEM_COMPUTE()
         If CInt(lblZAN.Text) < 0 Then
             MsgBox("残数＜０の為、登録はできません。", MsgBoxStyle.OkOnly)
             Exit Sub

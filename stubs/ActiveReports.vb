@@ -81,6 +81,7 @@ Namespace GrapeCity.ActiveReports
     Public Class Printer
         Inherits PrintDocument
 
+        Private Const C_DPI As Integer = 200
         Private ReadOnly mDocument As SectionDocument
         Private mintPage, mintLast As Integer
 
@@ -105,7 +106,12 @@ Namespace GrapeCity.ActiveReports
                 mintPage = Math.Max(PrinterSettings.FromPage - 1, 0)
                 mintLast = Math.Min(PrinterSettings.ToPage - 1, mintLast)
             End If
-            If mintPage > mintLast Then e.Cancel = True
+            If mintPage > mintLast Then
+                e.Cancel = True
+            Else
+                ' Mono's print path to CUPS sizes the whole job's paper from DefaultPageSettings.
+                DefaultPageSettings.Landscape = mDocument.Pages(mintPage).Width > mDocument.Pages(mintPage).Height
+            End If
         End Sub
 
         Protected Overrides Sub OnQueryPageSettings(e As QueryPageSettingsEventArgs)
@@ -115,8 +121,17 @@ Namespace GrapeCity.ActiveReports
 
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
-            ' The printer's graphics count in hundredths of an inch.
-            mDocument.Pages(mintPage).Draw(e.Graphics, 0, 0, 100)
+            ' The page is drawn into an image of C_DPI dots an inch, laid on the printer's graphics in
+            ' hundredths of an inch: Mono's print path to CUPS places images truly, but not text.
+            Dim page As Page = mDocument.Pages(mintPage)
+            Using bmp As New Bitmap(CInt(page.Width * C_DPI), CInt(page.Height * C_DPI))
+                bmp.SetResolution(C_DPI, C_DPI)
+                Using g As Graphics = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    page.Draw(g, 0, 0, C_DPI)
+                End Using
+                e.Graphics.DrawImage(bmp, 0, 0, page.Width * 100, page.Height * 100)
+            End Using
             mintPage += 1
             e.HasMorePages = mintPage <= mintLast
         End Sub

@@ -178,8 +178,9 @@ End Namespace
 Namespace NnsTextBox
 
     ''' <summary>
-    ''' A TextBox with the suite's input settings: NumOnly takes digits only, NnsSelAll selects all on
-    ''' entry, and an empty box takes NnsDefault when it is left.
+    ''' A TextBox with the suite's input settings: the numeric modes Confirm (value 1) and NumOnly take
+    ''' digits only, NnsSelAll selects all on entry, NnsNextFocus moves on to the next control on Enter,
+    ''' and an empty box takes NnsDefault when it is left.
     ''' </summary>
     Public Class NnsTextBox
         Inherits TextBox
@@ -212,11 +213,17 @@ Namespace NnsTextBox
         Public Property Nnsﾏｲﾅｽ As Boolean
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
-            If NnsMode = USE_MODE.NumOnly AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) Then
+            If NnsMode <> USE_MODE.Normal AndAlso Not Char.IsControl(e.KeyChar) AndAlso (e.KeyChar < "0"c OrElse e.KeyChar > "9"c) Then
                 e.Handled = True
             End If
             MyBase.OnKeyPress(e)
         End Sub
+
+        ''' <summary>Enter moves on here, before the form's KeyPreview sees the key.</summary>
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If keyData = Keys.Enter AndAlso NnsNextFocus Then Return FindForm().SelectNextControl(Me, True, True, True, True)
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
 
         Protected Overrides Sub OnEnter(e As EventArgs)
             MyBase.OnEnter(e)
