@@ -195,6 +195,28 @@ Public Module Harness
         Pump()
     End Sub
 
+    ''' <summary>
+    ''' Keys typed into the focused control of frm, as the message loop hands them on: each key down, then
+    ''' the character of a letter, a digit or Enter.
+    ''' </summary>
+    Public Sub TypeKeys(frm As Form, ParamArray pressed() As Keys)
+        For Each key As Keys In pressed
+            SendToFocus(frm, &H100, key)
+            If (key >= Keys.A AndAlso key <= Keys.Z) OrElse (key >= Keys.D0 AndAlso key <= Keys.D9) OrElse key = Keys.Enter Then
+                SendToFocus(frm, &H102, AscW(Char.ToLower(ChrW(key))))
+            End If
+        Next
+    End Sub
+
+    Private Sub SendToFocus(frm As Form, intMsg As Integer, intParam As Integer)
+        Dim ctl As Control = frm.ActiveControl
+        Dim msg As Message = Message.Create(ctl.Handle, intMsg, New IntPtr(intParam), IntPtr.Zero)
+        If ctl.PreProcessControlMessage(msg) <> PreProcessControlState.MessageProcessed Then
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {msg})
+        End If
+        Pump()
+    End Sub
+
     Public Sub Search(frm As mFrmH8202MT, strMaker As String, strHinban As String, strHDenp As String)
         frm.txtMAKER.Text = strMaker
         frm.cbHinban.Checked = strHinban IsNot Nothing

@@ -97,6 +97,37 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub Dialog_F12_InAStoreBoxJustTyped_CountsItsNewQuantity()
+        WithProgram(Sub(frm)
+                        Search(frm, "101", "A-100", "5001")
+                        Dim row As DataRow = MainRow("A-100", "BLK", "M")
+                        WhenItemDialog(Sub(item)
+                                           item.txtData04.Focus()
+                                           TypeKeys(item, Keys.D9, Keys.D0, Keys.F12)
+                                           item.CntFP1.cntFkey_Down_Chk(3)
+                                       End Sub)
+                        DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
+                        Assert.Equal({"残数＜０の為、登録はできません。"}, Messages)
+                        Assert.Equal({0, 2, 0}, {row("DATA04"), row("DATA00"), row("SUMI")}.Select(Function(v) CInt(v)).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Dialog_StoreBoxes_RefuseLettersAndEnterMovesOn()
+        WithProgram(Sub(frm)
+                        Search(frm, "101", "A-100", "5001")
+                        Dim row As DataRow = MainRow("A-100", "BLK", "M")
+                        WhenItemDialog(Sub(item)
+                                           item.txtData01.Focus()
+                                           TypeKeys(item, Keys.X, Keys.Enter, Keys.D1, Keys.F12)
+                                       End Sub)
+                        DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
+                        Assert.Empty(Messages)
+                        Assert.Equal({3, 1, 6, 1}, {row("DATA01"), row("DATA02"), row("DATA00"), row("SUMI")}.Select(Function(v) CInt(v)).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub F3_ClearsTheScreen()
         WithProgram(Sub(frm)
                         Search(frm, "101", "A-100", "5001")
