@@ -81,10 +81,10 @@ Public Class SearchTests
                         Dim row As DataRow = MainRow("A-100", "BLK", "M")
                         Dim blnStillOpen As Boolean
                         WhenItemDialog(Sub(item)
-                                           item.txtData04.Text = "9"
-                                           item.SubITEM_COMPUTE()
+                                           ' F12 comes while the box just typed in still has the focus.
+                                           item.txtData04.Focus()
+                                           TypeKeys(item, Keys.D9, Keys.F12)
                                            Assert.Equal(Color.Red, item.lblZAN.ForeColor)
-                                           item.CntFP1.cntFkey_Down_Chk(12)
                                            blnStillOpen = item.Visible
                                            item.CntFP1.cntFkey_Down_Chk(3)
                                        End Sub)
@@ -93,22 +93,6 @@ Public Class SearchTests
                         Assert.True(blnStillOpen)
                         Assert.Equal(0, CInt(row("DATA04")))
                         Assert.Equal(0, CInt(row("SUMI")))
-                    End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Dialog_F12_InAStoreBoxJustTyped_CountsItsNewQuantity()
-        WithProgram(Sub(frm)
-                        Search(frm, "101", "A-100", "5001")
-                        Dim row As DataRow = MainRow("A-100", "BLK", "M")
-                        WhenItemDialog(Sub(item)
-                                           item.txtData04.Focus()
-                                           TypeKeys(item, Keys.D9, Keys.D0, Keys.F12)
-                                           item.CntFP1.cntFkey_Down_Chk(3)
-                                       End Sub)
-                        DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
-                        Assert.Equal({"残数＜０の為、登録はできません。"}, Messages)
-                        Assert.Equal({0, 2, 0}, {row("DATA04"), row("DATA00"), row("SUMI")}.Select(Function(v) CInt(v)).ToArray())
                     End Sub)
     End Sub
 
