@@ -46,6 +46,7 @@ Public Class mFrmH8202MT
         gobjSyohn = Nothing
         gobjIDOTZ = Nothing
         gFrmMs_Get = Nothing
+        gFrmItem.Dispose()
 
     End Sub
 
