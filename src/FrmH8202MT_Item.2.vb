@@ -377,9 +377,9 @@ Partial Public Class FrmH8202MT_Item
         lblGOUKEI.Text = Format(lintGOUKEI, "0")
         ' Remainder = purchased minus total. For example, purchased 10 with stores 3 and 4 gives a
         ' total of 7 and a remainder of 3, shown in green. Stores 6 and 6 give 12 and -2, shown in
-        ' red, and the save is refused. Unlike the store boxes, txtSIIRESU goes through CInt
-        ' directly, so it must hold a number.
-        lintZAN = CInt(txtSIIRESU.Text) - CInt(lblGOUKEI.Text)
+        ' red, and the save is refused. txtSIIRESU may hold a thousands separator, so it goes
+        ' through CInt, not Val; left blank, it counts as 0.
+        lintZAN = If(txtSIIRESU.Text = "", 0, CInt(txtSIIRESU.Text)) - CInt(lblGOUKEI.Text)
 
         lblZAN.Text = Format(lintZAN, "0")
         If lintZAN >= 0 Then
@@ -421,7 +421,7 @@ Partial Public Class FrmH8202MT_Item
         ' this dialog was opened for.
         drwMain = gdtbMain.Rows(gintItemRow)
 
-        drwMain.Item("SIIRESUU") = CInt(txtSIIRESU.Text)
+        drwMain.Item("SIIRESUU") = If(txtSIIRESU.Text = "", 0, CInt(txtSIIRESU.Text))
 
         If IsDone Then
             drwMain.Item("SUMI") = 1
@@ -437,9 +437,8 @@ Partial Public Class FrmH8202MT_Item
         For lint1 = 1 To gintTenpo_Max
             ' The store number is padded to two digits, so store 7 goes to column "DATA07".
             lstrColumnName = "DATA" & Format(lint1, "00")
-            ' These values go through CInt, not Val, so each box in range must hold a number when
-            ' the row is saved.
-            drwMain.Item(lstrColumnName) = CInt(gtxtData(lint1).Text)
+            ' Read as the totals read them, so a blank box is saved as 0.
+            drwMain.Item(lstrColumnName) = CInt(Val(gtxtData(lint1).Text))
         Next
 
     End Sub

@@ -379,6 +379,7 @@ Public Class mFrmH8202MT
 
                 gintPrintType = 1
                 FrmRptPrint.ShowDialog()
+                FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
 
                 '印字したグリッドの済フラグを立てる
@@ -995,11 +996,11 @@ Public Class mFrmH8202MT
         Dim intHDenp As Integer
         Dim intCnt As Integer
 
-        intMaker = CInt(txtMAKER.Text)
+        ' A blank or non-numeric maker or order number parses to 0.
+        Integer.TryParse(txtMAKER.Text, intMaker)
         strHinbanN = Trim(txtHINBAN.Text)
         blnHinban = cbHinban.Checked
         blnHDenp = cbHDenp.Checked
-        ' A non-numeric order number parses to 0.
         Integer.TryParse(txtHDENP.Text, intHDenp)
 
         intCnt = FncHAIBN_TR_GET(intMaker, strHinbanN, intHDenp, blnHinban, blnHDenp)
@@ -1007,7 +1008,7 @@ Public Class mFrmH8202MT
         If intCnt <= 0 Then
             Dim msg As String = "配分データはありませんでした。" + ControlChars.CrLf + ControlChars.CrLf
 
-            If gintSwitchMakerSiire = 1 Then
+            If gintSwitchMakerSiire <> 0 Then
                 msg += "  仕入先 : "
             Else
                 msg += "メーカー : "
@@ -1509,15 +1510,17 @@ Public Class mFrmH8202MT
         For intI As Integer = 0 To gdtbMain.Rows.Count - 1
             Dim rowM As DataRow = gdtbMain.Rows(intI)
 
-            ' Each row is deleted and then re-inserted. A failure is recorded, but the loop
-            ' carries on through the remaining rows.
+            ' Each row is deleted and then re-inserted. A failure has rolled the transaction back,
+            ' so the loop stops there.
             If FncHAIBN_Delete_Syori(rowM) = True Then
                 If FncHAIBN_Insert_Syori(rowM) = True Then
                 Else
                     FncHAIBN_UpDate_main = False
+                    Exit For
                 End If
             Else
                 FncHAIBN_UpDate_main = False
+                Exit For
             End If
         Next
 

@@ -197,12 +197,12 @@ Public Module Harness
 
     ''' <summary>
     ''' Keys typed into the focused control of frm, as the message loop hands them on: each key down, then
-    ''' the character of a letter, a digit or Enter.
+    ''' the character of a letter, a digit, Enter or Backspace.
     ''' </summary>
     Public Sub TypeKeys(frm As Form, ParamArray pressed() As Keys)
         For Each key As Keys In pressed
             SendToFocus(frm, &H100, key)
-            If (key >= Keys.A AndAlso key <= Keys.Z) OrElse (key >= Keys.D0 AndAlso key <= Keys.D9) OrElse key = Keys.Enter Then
+            If (key >= Keys.A AndAlso key <= Keys.Z) OrElse (key >= Keys.D0 AndAlso key <= Keys.D9) OrElse key = Keys.Enter OrElse key = Keys.Back Then
                 SendToFocus(frm, &H102, AscW(Char.ToLower(ChrW(key))))
             End If
         Next

@@ -30,6 +30,17 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Public Sub F12_WithAFailingRow_WritesNoRowAfterIt()
+        WithProgram(Sub(frm)
+                        Search(frm, "101", Nothing, "5001")
+                        frm.CntFP.cntFkey_Down_Chk(Const_F12)
+                        Assert.Equal({"配分表の登録はできませんでした。"}, Messages)
+                        ' WHT M, after the failing BLK L, would gain its main store's row if it were rewritten.
+                        Assert.Equal(16L, Scalar("SELECT COUNT(*) FROM HAIBN_M2"))
+                    End Sub, Sub() Exec("CREATE TRIGGER FAIL_BLK_L BEFORE INSERT ON HAIBN_M2 FOR EACH ROW IF NEW.COLOR = 'BLK' AND NEW.SSIZE = 'L' THEN SIGNAL SQLSTATE '45000'; END IF"))
+    End Sub
+
+    <Fact>
     Public Sub F11_WritesASlipPerStoreCopiesMissingProductsAndConfirms()
         WithProgram(Sub(frm)
                         Search(frm, "101", Nothing, "5001")

@@ -39,6 +39,9 @@ Public Class SearchTests
                         Assert.Contains("品番 : Z-999", Messages(0))
                         Assert.False(frm.CntFP.mcntFPintF_FUNC(Const_F6) Or frm.CntFP.mcntFPintF_FUNC(Const_F12))
                         Assert.True(frm.txtMAKER.Enabled)
+                        ' A maker that is not a number, as pasted, is searched as maker 0.
+                        Search(frm, "A1", Nothing, "5001")
+                        Assert.Contains("メーカー : 0", Messages(1))
                     End Sub)
     End Sub
 
@@ -108,6 +111,24 @@ Public Class SearchTests
                         DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
                         Assert.Empty(Messages)
                         Assert.Equal({3, 1, 6, 1}, {row("DATA01"), row("DATA02"), row("DATA00"), row("SUMI")}.Select(Function(v) CInt(v)).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Dialog_BlankBoxes_CountAsZero()
+        WithProgram(Sub(frm)
+                        Search(frm, "101", "A-100", "5001")
+                        Dim row As DataRow = MainRow("A-100", "BLK", "M")
+                        WhenItemDialog(Sub(item)
+                                           ' A blank purchased quantity leaves 0 - 8: the save is refused.
+                                           item.txtSIIRESU.Focus()
+                                           TypeKeys(item, Keys.Back, Keys.F12, Keys.D1, Keys.D0)
+                                           item.txtData01.Focus()
+                                           TypeKeys(item, Keys.Back, Keys.F12)
+                                       End Sub)
+                        DoubleClickRow(frm, gdtbMain.Rows.IndexOf(row))
+                        Assert.Equal({"残数＜０の為、登録はできません。"}, Messages)
+                        Assert.Equal({10, 0, 5, 5, 1}, {row("SIIRESUU"), row("DATA01"), row("DATA02"), row("DATA00"), row("SUMI")}.Select(Function(v) CInt(v)).ToArray())
                     End Sub)
     End Sub
 
