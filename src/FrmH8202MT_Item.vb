@@ -67,7 +67,7 @@ Partial Public Class FrmH8202MT_Item
     ''' <summary>
     ''' メニューフォームでのファンクションキーごとの処理
     ''' </summary>
-    Private Sub Frm分析表示_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmH8202MT_Item_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F1 To Keys.F24
                 '##ファンクションキーパネル以外でもキー処理したい場合は追加してください。

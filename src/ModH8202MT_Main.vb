@@ -108,7 +108,7 @@ Module ModH8202MT_Main
     Public gintIni端末 As Integer                '端末ｲﾝﾃﾞｯｸｽ
     Public gstrIni端末名称 As String             '端末名称
     Public glngIni担当者 As Long                '担当者ｺｰﾄﾞ
-    Public gintInt複数起動 As Integer            '複数起動
+    Public gintIni複数起動 As Integer            '複数起動
     Public gstrIniオラクル As String
     Public gstrIniCSV_READ_PATH As String        'データファイルのパス（ｲﾝﾎﾟｰﾄ用）
     Public gstrIniCSV_READ_PATHLast As String        'データファイルのパス（ｲﾝﾎﾟｰﾄ用historyなし）

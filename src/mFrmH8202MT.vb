@@ -103,7 +103,7 @@ Public Class mFrmH8202MT
         gintIni端末 = gobjCommDB.Xml初期設定.Xml端末
         gstrIni端末名称 = gobjCommDB.Xml初期設定.Xml端末名称
         glngIni担当者 = gobjCommDB.Xml初期設定.Xml担当者
-        gintInt複数起動 = gobjCommDB.Xml初期設定.Xml複数起動
+        gintIni複数起動 = gobjCommDB.Xml初期設定.Xml複数起動
 
         gstrIniオラクル = gobjCommDB.Xml初期設定.Xmlオラクル
         gstrIniCSV_READ_PATH = gobjCommDB.Xml初期設定.XmlCSV_READ_PATH
@@ -221,7 +221,7 @@ Public Class mFrmH8202MT
 
     End Sub
 
-    Private Sub FrmH8202MT_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub mFrmH8202MT_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         gHeaderTitle = "商 品 配 分 表"
         'Display Clear
@@ -320,7 +320,7 @@ Public Class mFrmH8202MT
     Private Sub subCommand_処理()
 
     End Sub
-    Private Sub dgvDisp_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub mFrmH8202MT_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode >= System.Windows.Forms.Keys.F1 And e.KeyCode <= System.Windows.Forms.Keys.F24 Then
             '///ファンクションキー表示検査
@@ -1038,7 +1038,7 @@ Public Class mFrmH8202MT
 
     End Sub
 
-    Private Function FncHAIBN_TR_GET(ByVal intSiire As Integer, ByVal strHinbanN As String, ByVal intHDenp As Integer, _
+    Private Function FncHAIBN_TR_GET(ByVal intMaker As Integer, ByVal strHinbanN As String, ByVal intHDenp As Integer, _
                                      ByVal blnHinban As Boolean, ByVal blnHDenp As Boolean) As Integer
         Dim intCnt As Integer = 0
         Dim rowM As DataRow
@@ -1046,11 +1046,11 @@ Public Class mFrmH8202MT
 
         Dim dtbTable As DataTable = New DataTable
 
-        strSQL = FncHAIBN_Get_SQL(intSiire, strHinbanN, intHDenp, blnHinban, blnHDenp)
+        strSQL = FncHAIBN_Get_SQL(intMaker, strHinbanN, intHDenp, blnHinban, blnHDenp)
         gdtbMain.Clear()
 
         If FncSQL_Read_Exec(strSQL, dtbTable) = True Then
-            Call subdtbTable_To_gdtvMain(dtbTable)
+            Call subdtbTable_To_gdtbMain(dtbTable)
             intCnt = gdtbMain.Rows.Count
             If intCnt <= 0 Then
             Else
@@ -1175,11 +1175,11 @@ Public Class mFrmH8202MT
     End Function
 
     ''' <summary>
-    ''' データーテーブルからgdtvMainにデーターを追加
+    ''' データーテーブルからgdtbMainにデーターを追加
     ''' </summary>
     ''' <param name="dtbTable">データーソース</param>
     ''' <remarks></remarks>
-    Private Sub subdtbTable_To_gdtvMain(ByVal dtbTable As DataTable)
+    Private Sub subdtbTable_To_gdtbMain(ByVal dtbTable As DataTable)
 
         Dim rowT As DataRow
         Dim rowM As DataRow
@@ -1693,7 +1693,7 @@ Public Class mFrmH8202MT
 
         gdtbMain.Clear()
         Dim intI As Integer
-        ' The five key columns must stay in this order, because subdtbTable_To_gdtvMain builds its
+        ' The five key columns must stay in this order, because subdtbTable_To_gdtbMain builds its
         ' Find array as MAKER, HINBAN, COLOR, SSIZE, HDENP.
         Dim column() As DataColumn = New DataColumn(4) {}    '排他制御主キー
         column(0) = gdtbMain.Columns.Add("MAKER", GetType(Integer))

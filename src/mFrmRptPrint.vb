@@ -9,8 +9,8 @@ Imports GrapeCity.ActiveReports
 ''' </summary>
 Public Class mFrmRptPrint
     Const mstrPGMID = "mFrmRptPrint"
-    Dim WithEvents btn1 As New ToolStripButton("F1 終了")
-    Dim WithEvents btn2 As New ToolStripButton("F9 印刷")
+    Dim WithEvents btn終了 As New ToolStripButton("F1 終了")
+    Dim WithEvents btn印刷 As New ToolStripButton("F9 印刷")
 
     Delegate Sub CreatereportDelegate()
 
@@ -35,7 +35,7 @@ Public Class mFrmRptPrint
         End With
     End Sub
 
-    Private Sub mFrmRptPrint_get_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mFrmRptPrint_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim thdMain As System.Threading.Thread
         gobjCommDB.pfcGetSysdate()
         gobjCommDB.pfcGetRrinrSEQ_999()
@@ -47,7 +47,7 @@ Public Class mFrmRptPrint
                 ' The thread only hands subCreateRun back to the UI thread through Invoke, so the
                 ' report runs after Load has returned and the message loop picks up the call.
                 ' IsBackground keeps a waiting thread from holding the process open.
-                thdMain = New System.Threading.Thread(AddressOf Thread1)
+                thdMain = New System.Threading.Thread(AddressOf subCreateRun_Invoke)
                 thdMain.IsBackground = True
                 thdMain.SetApartmentState(Threading.ApartmentState.STA)
                 thdMain.Start()
@@ -94,7 +94,7 @@ Public Class mFrmRptPrint
         End Select
     End Sub
 
-    Private Sub Thread1()
+    Private Sub subCreateRun_Invoke()
         Me.Viewer1.Invoke(New CreatereportDelegate(AddressOf subCreateRun))
     End Sub
 
@@ -108,7 +108,7 @@ Public Class mFrmRptPrint
         End If
     End Sub
 
-    Private Sub rptmFrmRptPrint_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub mFrmRptPrint_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         With Me
             .StartPosition = FormStartPosition.CenterScreen
             .MaximizeBox = False
@@ -118,8 +118,8 @@ Public Class mFrmRptPrint
 
             With .Viewer1.Toolbar.ToolStrip
                 ' Print is added before Exit, so it sits first among the added buttons.
-                .Items.Add(btn2)
-                .Items.Add(btn1)
+                .Items.Add(btn印刷)
+                .Items.Add(btn終了)
             End With
         End With
     End Sub
@@ -132,11 +132,11 @@ Public Class mFrmRptPrint
         End If
     End Sub
 
-    Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
+    Private Sub btn印刷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn印刷.Click
         subPRINT_Go()
     End Sub
 
-    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+    Private Sub btn終了_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn終了.Click
         Me.Close()
     End Sub
 
