@@ -34,29 +34,29 @@ Partial Public Class FrmH8202MT_Item
         CntFP1.mcntFP_Init()   'cntFPファンクションキーパネルの表示(cntFuncKeyPanel)
         ' The slot index equals the function key number handled in CntFP1_cntFkey_Down.
         CntFP1.mcntFPintF_FUNC(0) = True
-        CntFP1.mcntFPintF_FUNC(3) = True
-        CntFP1.mcntFPstrL_NAME(3) = "F3"
-        CntFP1.mcntFPstrB_NAME(3) = "中止"
-        CntFP1.mcntFPcolBColor(3) = Color.LightPink
-        CntFP1.mcntFPcolFColor(3) = Color.Red
+        CntFP1.mcntFPintF_FUNC(Const_F3) = True
+        CntFP1.mcntFPstrL_NAME(Const_F3) = "F3"
+        CntFP1.mcntFPstrB_NAME(Const_F3) = "中止"
+        CntFP1.mcntFPcolBColor(Const_F3) = Color.LightPink
+        CntFP1.mcntFPcolFColor(Const_F3) = Color.Red
 
-        CntFP1.mcntFPintF_FUNC(8) = True
-        CntFP1.mcntFPstrL_NAME(8) = "F8"
-        CntFP1.mcntFPstrB_NAME(8) = "画像"
-        CntFP1.mcntFPcolBColor(8) = gcolBＣＳＶ
-        CntFP1.mcntFPcolFColor(8) = gcolFＣＳＶ
+        CntFP1.mcntFPintF_FUNC(Const_F8) = True
+        CntFP1.mcntFPstrL_NAME(Const_F8) = "F8"
+        CntFP1.mcntFPstrB_NAME(Const_F8) = "画像"
+        CntFP1.mcntFPcolBColor(Const_F8) = gcolBＣＳＶ
+        CntFP1.mcntFPcolFColor(Const_F8) = gcolFＣＳＶ
 
-        CntFP1.mcntFPintF_FUNC(11) = True
-        CntFP1.mcntFPstrL_NAME(11) = "F11"
-        CntFP1.mcntFPstrB_NAME(11) = "未処理"
-        CntFP1.mcntFPcolBColor(11) = Color.Black
-        CntFP1.mcntFPcolFColor(11) = Color.White
+        CntFP1.mcntFPintF_FUNC(Const_F11) = True
+        CntFP1.mcntFPstrL_NAME(Const_F11) = "F11"
+        CntFP1.mcntFPstrB_NAME(Const_F11) = "未処理"
+        CntFP1.mcntFPcolBColor(Const_F11) = Color.Black
+        CntFP1.mcntFPcolFColor(Const_F11) = Color.White
 
-        CntFP1.mcntFPintF_FUNC(12) = True
-        CntFP1.mcntFPstrL_NAME(12) = "F12"
-        CntFP1.mcntFPstrB_NAME(12) = "済み"
-        CntFP1.mcntFPcolBColor(12) = Color.White
-        CntFP1.mcntFPcolFColor(12) = Color.Black
+        CntFP1.mcntFPintF_FUNC(Const_F12) = True
+        CntFP1.mcntFPstrL_NAME(Const_F12) = "F12"
+        CntFP1.mcntFPstrB_NAME(Const_F12) = "済み"
+        CntFP1.mcntFPcolBColor(Const_F12) = Color.White
+        CntFP1.mcntFPcolFColor(Const_F12) = Color.Black
         Call CntFP1.cntsubFP_Disp(1)
 
     End Sub
@@ -82,13 +82,13 @@ Partial Public Class FrmH8202MT_Item
 #Region "CntFkey_Down(値は各自設定) "
     Private Sub CntFP1_cntFkey_Down(ByVal e As Integer) Handles CntFP1.cntFkey_Down
         Select Case e
-            Case 3
+            Case Const_F3
                 ' gblnItem_Ok tells the caller whether the row was saved. F3 closes with it False
                 ' and leaves the row untouched.
                 gblnItem_Ok = False
                 Me.Close()
 
-            Case 8
+            Case Const_F8
                 With gFrmH8410MT
                     .mintMAKER = txtMaker.Text
                     .mstrHINBAN = txtHinban.Text
@@ -97,13 +97,13 @@ Partial Public Class FrmH8202MT_Item
                     Call .ShowDialog()
                 End With
 
-            Case 11
+            Case Const_F11
                 Call Subbtn未処理_Click()
                 ' A refused save (remainder below 0) keeps the dialog open.
                 If CInt(lblZAN.Text) < 0 Then Exit Sub
                 gblnItem_Ok = True
                 Me.Close()
-            Case 12
+            Case Const_F12
                 Call Subbtn済_Click()
                 ' A refused save (remainder below 0) keeps the dialog open.
                 If CInt(lblZAN.Text) < 0 Then Exit Sub
@@ -365,7 +365,6 @@ Partial Public Class FrmH8202MT_Item
         lintGOUKEI = 0
         lintZAN = 0
 
-        lintGOUKEI = 0
         ' Only the first gintTenpo_Max of the 99 boxes are counted. Execute writes the same range,
         ' so the total and the saved columns cover the same stores.
         For lint1 = 1 To gintTenpo_Max

@@ -609,8 +609,6 @@ Public Class mFrmH8202MT
     ''' <returns>True：成功、False：失敗</returns>
     Private Function FncSQL_write_Exec(ByVal strSQL As String) As Boolean
 
-        Dim InsCnt As Integer
-
         FncSQL_write_Exec = True
 
         Try
@@ -623,7 +621,7 @@ Public Class mFrmH8202MT
             ' mtrnOracle must already have been started with BeginTransaction on mcnnMate before
             ' any write goes through here.
             mcmdMate.Transaction = mtrnOracle
-            InsCnt = mcmdMate.ExecuteNonQuery()
+            mcmdMate.ExecuteNonQuery()
 
             FncSQL_write_Exec = True
 
@@ -674,7 +672,7 @@ Public Class mFrmH8202MT
         Dim drTenpo As DataRow
         Dim intI As Integer
         Dim intCnt As Integer = 0
-        Dim dgvCol As DataGridViewTextBoxColumn = New DataGridViewTextBoxColumn
+        Dim dgvCol As DataGridViewTextBoxColumn
         Dim strName As String
 
         For intI = 0 To gdtbTenpo.Rows.Count - 1
@@ -696,7 +694,6 @@ Public Class mFrmH8202MT
                 'dgvMain　左側　表示用　店舗データー
                 strName = "DATA" + Format(intCnt, "00")
 
-                dgvCol = Nothing
                 dgvCol = New DataGridViewTextBoxColumn
                 dgvCol.Name = strName
                 dgvCol.DataPropertyName = strName
@@ -720,9 +717,7 @@ Public Class mFrmH8202MT
     Private Sub SubFrmItem_Set()
 
         Dim intI, intCol, intTenpoCd As Integer
-        Dim blbl As New Label
         Dim dr As DataRow
-        Dim txt As New TextBox
 
         With gFrmItem
             '単品の項目のデータ作成
@@ -837,14 +832,9 @@ Public Class mFrmH8202MT
         Dim RTN As Boolean = True
         Dim i As Integer
         Dim intKosu As Integer
-        Dim intMaker As Integer = CInt(Row("MAKER"))
         Dim intTenpo As Integer
         Dim drTenpo As DataRow
-        Dim strColor As String
         Dim strName As String
-        Dim strHinban As String = CStr(Row("HINBAN"))
-        strColor = CStr(Row("COLOR"))
-        Dim strSSize As String = CStr(Row("SSIZE"))
 
         intTenpo = 0
         intKosu = 0
@@ -1571,15 +1561,11 @@ Public Class mFrmH8202MT
 
         Dim blnReturn As Boolean = True
 
-        Dim intMaker As Integer = Row("MAKER")
         Dim intData As Integer
         Dim drTenpo As DataRow
 
         Dim strTenpo As String
         Dim intTenpo, intKosu As Integer
-        Dim strHinban As String = Row("HINBAN")
-        Dim strColor As String = Row("COLOR")
-        Dim strSSize As String = Row("SSIZE")
         Dim strSQL As String = ""
 
         '更新データー作成
